@@ -1,0 +1,4 @@
+Partial Class Frm_GensState
+    Inherits System.Windows.Forms.Form
+
+End Class

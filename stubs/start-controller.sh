@@ -12,7 +12,7 @@ dotnet build "$S/Controller" -o "$S/Controller/bin/out" -v q -nologo >/dev/null
 rm -f /tmp/ttyHED0 /tmp/ttyHED1
 socat pty,raw,echo=0,link=/tmp/ttyHED0 pty,raw,echo=0,link=/tmp/ttyHED1 &
 SOCAT=$!
-trap 'kill $SOCAT $CTRL 2>/dev/null' EXIT
+trap 'kill $SOCAT $CTRL 2>/dev/null; wait' EXIT
 trap 'exit 1' INT TERM
 while [ ! -e /tmp/ttyHED0 ] || [ ! -e /tmp/ttyHED1 ]; do sleep 0.1; done
 unset MONO_IOMAP

@@ -1,7 +1,8 @@
 ' Stand-in for the generator controller device: a Modbus RTU slave on a serial line.
 ' It answers functions 1, 3, 4, 5, 6, 9 and 10 from its memories, which keep what is written:
 ' 65536 registers (3, 4 read and 6 writes), 65536 coils (1 reads and 5 writes) and a byte memory
-' at 32-bit addresses (10 writes and 9 reads). Frames with a bad CRC or another address get no reply.
+' at 32-bit addresses (10 writes and 9 reads). Frames with a bad CRC or another address (other than
+' address 0 with function 9 or 10) get no reply.
 ' Usage: mono Controller.exe PORT [ADDRESS=1] [BAUD=9600] [SEEDFILE of decimal "address value" lines]
 ' With CONTROLLER_LOG set, each request is logged to stderr in one line.
 Imports System.Collections.Generic
@@ -43,8 +44,8 @@ Module Controller
                 buf.RemoveRange(0, need)
                 Dim reply = Answer(frame)
                 If Environment.GetEnvironmentVariable("CONTROLLER_LOG") IsNot Nothing Then
-                    Console.Error.WriteLine("addr {0} fn {1} {2} -> {3}", frame(0), frame(1), BitConverter.ToString(frame, 2, need - 4),
-                                            If(reply Is Nothing, "no reply", BitConverter.ToString(reply)))
+                    Console.Error.WriteLine("addr {0} fn {1} {2}, {3} bytes -> {4}", frame(0), frame(1), BitConverter.ToString(frame, 2, 4),
+                                            need, If(reply Is Nothing, "no reply", reply.Length & " bytes"))
                 End If
                 If reply IsNot Nothing Then port.Write(reply, 0, reply.Length)
             Loop

@@ -19,4 +19,18 @@ Public Enum Enum_NodeType As Byte
     HalfRow_Str = 7
     HalfRow_Icon = 8
     HalfRow_Value = 9
+    ' The user-page editors name the same row kinds by their layout: a one-column (two-row) item
+    ' spans both cells of its row, a two-column (one-row) item takes one cell.
+    OneColumn_Txt = 4
+    OneColumn_Img = 5
+    OneColumn_Para = 6
+    TwoColumn_Txt = 7
+    TwoColumn_Img = 8
+    TwoColumn_Para = 9
+    TwoRow = 4
+    TwoRow2 = 5
+    TwoRow3 = 6
+    Row1 = 7
+    Row2 = 8
+    Row3 = 9
 End Enum

@@ -1820,7 +1820,7 @@ ErrH:       '通信出错
                 ' Not binds to the comparison, so this reads (Not (word 2 = FFFFh)) Or (word 2 =
                 ' 0). Only FFFFh in word 2 selects the one-word form below.
                 If Not InData(i + 2) = &HFFFF Or InData(i + 2) = &H0 Then
-                    hour = ((InData(i + 2) Mod &H100) * &H100 + (InData(i + 2) >> 8)) << 16 + (InData(i + 1) Mod &H100) * &H100 + (InData(i + 1) >> 8)
+                    hour = (CLng((InData(i + 2) Mod &H100) * &H100 + (InData(i + 2) >> 8)) << 16) + (InData(i + 1) Mod &H100) * &H100 + (InData(i + 1) >> 8)
                 Else
                     ' One-word form: word 1 with its bytes swapped, so 3412h gives 1234h = 4660
                     ' hours.

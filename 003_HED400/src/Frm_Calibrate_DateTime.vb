@@ -78,6 +78,8 @@ Public Class Frm_Calibrate_DateTime
         Define_HED300.JZDataBuf(4) = DateTimePicker2.Value.Hour
         Define_HED300.JZDataBuf(5) = DateTimePicker2.Value.Minute
         Define_HED300.JZDataBuf(6) = DateTimePicker2.Value.Second
+        ' The module clock follows the release date in the monitor registers (89 to 95).
+        ComCmd.WriteJZData = (89 + Mod_Enum_HED300.JianKongAddr)
     End Sub
 
     Private Sub PCTime_Command_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PCTime_Command.Click
@@ -91,7 +93,7 @@ Public Class Frm_Calibrate_DateTime
         Define_HED300.JZDataBuf(4) = Now.Hour
         Define_HED300.JZDataBuf(5) = Now.Minute
         Define_HED300.JZDataBuf(6) = Now.Second
-
+        ComCmd.WriteJZData = (89 + Mod_Enum_HED300.JianKongAddr)
     End Sub
 
     Private Sub RuntimeSet_Command_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RuntimeSet_Command.Click

@@ -393,11 +393,11 @@ Partial Public Class Frm_Calibrate_VoltCurrent
             End If
             ' Any other language leaves this label unchanged.
             If Language = _Language.English Then
-                LblV_31.Text = DeadlineAction_C(JZSJData(33))
+                LblV_31.Text = DeadlineAction_E(JZSJData(33))
             ElseIf Language = _Language.TraditionalChinese Then
                 LblV_31.Text = DeadlineAction_TW(JZSJData(33))
             ElseIf Language = _Language.SimpleChinese Then
-                LblV_31.Text = DeadlineAction_E(JZSJData(33))
+                LblV_31.Text = DeadlineAction_C(JZSJData(33))
             End If
             ' A two-digit year gets a "20" prefix; each part is zero-padded to two digits.
             LblV_32.Text = "20" & Format(JZSJData(34), "00") & "-" & Format(JZSJData(35), "00") & "-" & Format(JZSJData(36), "00")

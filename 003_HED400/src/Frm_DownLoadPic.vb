@@ -1,5 +1,5 @@
 Imports SmartGen.Common
-Imports ParaSet_HED300.info_Text
+Imports HED400.ParaSet_HED300.info_Text
 Imports Common_HED300.Common_HED300
 Imports Define_HED300
 Imports Define_HED300.Information
@@ -156,6 +156,8 @@ Public Class Frm_DownLoadPic
                     ListPicDataStr.Add((CType((CInt(temdataclr.R) << 16), UInteger)) + CType((CInt(temdataclr.G) << 8), UInteger) + temdataclr.B)
                 Next
             Next
+            ' The picture goes to the controller with the next configuration write.
+            ComCmd.WritePicture = True
         End If
         ' Returns OK even with no picture loaded. PicData and ListPicDataStr then keep their
         ' previous contents.

@@ -1,5 +1,4 @@
 Imports System.Threading
-Imports Microsoft.VisualBasic.CallType
 Imports SmartGen
 
 Partial Public Class Frm_GensState

@@ -135,7 +135,7 @@ Module WorkMain_HED300
                             WorkNum = 0
                             Exit Select
                         End If
-                        If BigConfig_1900.ReadModValue(-1) = False Then
+                        If BigConfig_1800.ReadModValue(-1) = False Then
                             WorkNum = 0
                             Exit Select
                         End If
@@ -703,15 +703,45 @@ Module WorkMain_HED300
 
             Case 10
                 '写汉字闪存
+                If (ComCmd.WriteClearFlash = False) Then
+                    Exit Select
+                End If
+                NewReadWriteFont.ModAddr = ModAddr
+                NewReadWriteFont.ClearZK()
+                ComCmd.WriteClearFlash = False
 
             Case 11
                 '写字库汉字（字库中添加新汉字）
+                ' Characters are written only after the flash clear in step 10 has finished.
+                If (ComCmd.WriteChars = False Or ComCmd.WriteClearFlash = True) Then
+                    Exit Select
+                End If
+                If NewReadWriteFont.NewZK_Write() = False Then
+                    ZK.WriteZiKuFlag = False
+                    WorkNum = 0
+                    Exit Select
+                End If
+                ComCmd.WriteChars = False
+                ZK.WriteZiKuFlag = False
 
             Case 12
                 '写语言串
+                If (ComCmd.WriteLangString = False Or ComCmd.WriteClearFlash = True Or ComCmd.WriteChars = True) Then
+                    Exit Select
+                End If
+                NewReadWriteFont.writeLanguage()
+                ComCmd.WriteLangString = False
             Case 13
                 ''读ucode
+                If (ComCmd.ReadUcode = False) Then
+                    Exit Select
+                End If
+                ' Cleared before the transfer, so a failed read is not retried by itself.
                 ComCmd.ReadUcode = False
+                NewReadWriteFont.ModAddr = ModAddr
+                If NewReadWriteFont.ReadUnicode() = False Then
+                    WorkNum = 0
+                End If
             ' Catches values above 13 once a walk through the request steps is over. Setting 1
             ' makes the next pass poll.
             Case Else

@@ -1,0 +1,68 @@
+Imports System.IO
+Imports SmartGen
+Imports Xunit
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs the stand-in controller on a pty pair, seeded with address/value lines, loads a module
+''' as the main window does and opens the port the way Connect does.
+''' </summary>
+Public NotInheritable Class ControllerLink
+    Implements IDisposable
+
+    Public Shared ReadOnly Root As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", ".."))
+    Public Shared ReadOnly Messages As New List(Of String)
+    Private ReadOnly Proc As Process
+    Private WithEvents CloseBoxes As New Timer With {.Interval = 50}
+
+    Public Sub New(ByVal ModuleName As String, ByVal Seed As String)
+        Dim seedFile As String = Path.GetTempFileName()
+        File.WriteAllText(seedFile, Seed)
+        Dim info As New ProcessStartInfo("sh", String.Join(" ", Path.Combine(Root, "stubs", "start-controller.sh"), "1", "9600", seedFile)) With {.UseShellExecute = False}
+        info.EnvironmentVariables("HED_PTY") = "/tmp/ttyTest"
+        Proc = Process.Start(info)
+        Dim until As Date = Now.AddSeconds(60)
+        Do While Not File.Exists("/tmp/ttyTest0") AndAlso Now < until
+            Threading.Thread.Sleep(100)
+        Loop
+        Threading.Thread.Sleep(1500)
+        Common.ComCmd = New Common.Commands
+        Common.Current = FrmMain.CreateModule(ModuleName)
+        Common.COM = New IO.Ports.SerialPort("/tmp/ttyTest0", 9600)
+        Common.COM.Open()
+        Common.Com_Err = False
+        Common.ComCmd.isOpen = True
+        Messages.Clear()
+        CloseBoxes.Start()
+    End Sub
+
+    ''' <summary>Runs the module's cycle, as the main window's timer does, until Done holds.</summary>
+    Public Sub CycleUntil(ByVal Done As Func(Of Boolean), Optional ByVal Seconds As Integer = 60)
+        Dim until As Date = Now.AddSeconds(Seconds)
+        Do Until Done()
+            Assert.True(Now < until, "timed out")
+            Common.Current.Main_Cycle()
+            Application.DoEvents()
+        Loop
+    End Sub
+
+    ' Message boxes the cycle shows are noted and closed.
+    Private Sub CloseBoxes_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles CloseBoxes.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+            If f.GetType().Name.Contains("MessageBox") Then
+                Messages.Add(String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text)))
+                f.Close()
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseBoxes.Stop()
+        Common.ComCmd.isOpen = False
+        Common.COM.Close()
+        Process.Start("pkill", "-f ttyTest").WaitForExit()
+        Proc.WaitForExit(5000)
+    End Sub
+
+End Class

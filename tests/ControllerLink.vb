@@ -5,8 +5,8 @@ Imports Xunit
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Runs the stand-in controller on a pty pair, seeded with address/value lines, loads a module
-''' as the main window does and opens the port the way Connect does.
+''' Runs the stand-in controller on a pty pair, seeded with address/value lines, opens the main window,
+''' chooses the module and connects to the controller.
 ''' </summary>
 Public NotInheritable Class ControllerLink
     Implements IDisposable
@@ -14,6 +14,7 @@ Public NotInheritable Class ControllerLink
     Public Shared ReadOnly Root As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", ".."))
     Public Shared ReadOnly Messages As New List(Of String)
     Private ReadOnly Proc As Process
+    Public ReadOnly Main As FrmMain
     Private WithEvents CloseBoxes As New Timer With {.Interval = 50}
 
     Public Sub New(ByVal ModuleName As String, ByVal Seed As String)
@@ -28,22 +29,25 @@ Public NotInheritable Class ControllerLink
         Loop
         Threading.Thread.Sleep(1500)
         Common.ComCmd = New Common.Commands
-        Common.Current = FrmMain.CreateModule(ModuleName)
-        Common.COM = New IO.Ports.SerialPort("/tmp/ttyTest0", 9600)
-        Common.COM.Open()
-        Common.Com_Err = False
-        Common.ComCmd.isOpen = True
+        Common.COM = New IO.Ports.SerialPort
+        Main = New FrmMain
+        Main.Show()
+        Main.CmbModule.SelectedItem = ModuleName
+        Main.TxtPort.Text = "/tmp/ttyTest0"
+        Main.BtnConnect.PerformClick()
         Messages.Clear()
         CloseBoxes.Start()
+        Dim settled As Date = Now.AddSeconds(1.5)
+        CycleUntil(Function() Now > settled)
     End Sub
 
-    ''' <summary>Runs the module's cycle, as the main window's timer does, until Done holds.</summary>
+    ''' <summary>Lets the main window's timer run the module's cycle until Done holds.</summary>
     Public Sub CycleUntil(ByVal Done As Func(Of Boolean), Optional ByVal Seconds As Integer = 60)
         Dim until As Date = Now.AddSeconds(Seconds)
         Do Until Done()
             Assert.True(Now < until, "timed out")
-            Common.Current.Main_Cycle()
             Application.DoEvents()
+            Threading.Thread.Sleep(5)
         Loop
     End Sub
 
@@ -59,8 +63,8 @@ Public NotInheritable Class ControllerLink
 
     Public Sub Dispose() Implements IDisposable.Dispose
         CloseBoxes.Stop()
-        Common.ComCmd.isOpen = False
-        Common.COM.Close()
+        If Common.ComCmd.isOpen Then Main.BtnConnect.PerformClick()
+        Main.Close()
         Process.Start("pkill", "-f ttyTest").WaitForExit()
         Proc.WaitForExit(5000)
     End Sub

@@ -11,7 +11,7 @@ Namespace SmartGen
 
         Public Enum _Language
             简体中文 = 0 : 繁體中文 = 1 : English = 2
-            繁体中文 = 1 : ch = 0 : hk = 1 : China = 0 : Other = 2
+            繁体中文 = 1 : ch = 0 : hk = 1 : China = 0 : Other = 3
             CNLanguage = 0 : TWLanguage = 1 : ENLanguage = 2 : SimpChinese = 0 : TradChinese = 1
             SimpleChinese = 0 : 中文 = 0 : Chinese = 0 : TW = 1 : EN = 2
             ChineseTraditional = 1 : TraditionalChinese = 1 : ChineseTW = 1 : TotalChinese = 1

@@ -204,7 +204,7 @@ Public Class HED400
 
             ' The texts share one Try: the first missing one stops the rest.
             Try
-                Dim s As Object = Config_string
+                Dim s As ValueType = Config_string
                 For Each f As System.Reflection.FieldInfo In GetType(_Config_string).GetFields()
                     f.SetValue(s, doc.SelectSingleNode("//Strs/" & f.Name).Attributes("Value").Value)
                 Next

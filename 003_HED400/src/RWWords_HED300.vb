@@ -48,7 +48,7 @@ Friend Module RWWords_HED300
         Monitor_string.传感器4其他字符串 = stringFromConfig(BigConfig_1300, 245, 15, False)
         Monitor_string.传感器5其他字符串 = stringFromConfig(BigConfig_1300, 310, 15, False)
         Monitor_string.传感器6其他字符串 = stringFromConfig(BigConfig_1300, 375, 15, False)
-        Dim s As Object = Monitor_string
+        Dim s As ValueType = Monitor_string
         For n As Integer = 1 To 10
             s.GetType().GetField("维护" & n & "标签").SetValue(s, stringFromConfig(BigConfig_2100, 14 + 44 * (n - 1), 15, False))
             s.GetType().GetField("维护" & n & "扩展标签").SetValue(s, stringFromConfig(BigConfig_2100, 29 + 44 * (n - 1), 15, False))
@@ -61,7 +61,7 @@ Friend Module RWWords_HED300
     ''' <summary>Fills Config_string from the blocks just read: the same texts as Monitor_string and the SPN names.</summary>
     Public Sub Get_Config_string()
         Get_Monitor_string()
-        Dim s As Object = Config_string
+        Dim s As ValueType = Config_string
         For Each f As System.Reflection.FieldInfo In GetType(_Monitor_string).GetFields()
             s.GetType().GetField(f.Name).SetValue(s, f.GetValue(Monitor_string))
         Next

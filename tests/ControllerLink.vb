@@ -13,6 +13,7 @@ Public NotInheritable Class ControllerLink
 
     Public Shared ReadOnly Root As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", ".."))
     Public Shared ReadOnly Messages As New List(Of String)
+    Private Shared ReadOnly Pty As String = "/tmp/ttyTest" & Process.GetCurrentProcess().Id & "_"
     Private ReadOnly Proc As Process
     Public ReadOnly Main As FrmMain
     Private WithEvents CloseBoxes As New Timer With {.Interval = 50}
@@ -21,10 +22,10 @@ Public NotInheritable Class ControllerLink
         Dim seedFile As String = Path.GetTempFileName()
         File.WriteAllText(seedFile, Seed)
         Dim info As New ProcessStartInfo("sh", String.Join(" ", Path.Combine(Root, "stubs", "start-controller.sh"), "1", "9600", seedFile)) With {.UseShellExecute = False}
-        info.EnvironmentVariables("HED_PTY") = "/tmp/ttyTest"
+        info.EnvironmentVariables("HED_PTY") = Pty
         Proc = Process.Start(info)
         Dim until As Date = Now.AddSeconds(60)
-        Do While Not File.Exists("/tmp/ttyTest0") AndAlso Now < until
+        Do While Not File.Exists(Pty & "0") AndAlso Now < until
             Threading.Thread.Sleep(100)
         Loop
         Threading.Thread.Sleep(1500)
@@ -33,7 +34,7 @@ Public NotInheritable Class ControllerLink
         Main = New FrmMain
         Main.Show()
         Main.CmbModule.SelectedItem = ModuleName
-        Main.TxtPort.Text = "/tmp/ttyTest0"
+        Main.TxtPort.Text = Pty & "0"
         Main.BtnConnect.PerformClick()
         Messages.Clear()
         CloseBoxes.Start()
@@ -65,7 +66,7 @@ Public NotInheritable Class ControllerLink
         CloseBoxes.Stop()
         If Common.ComCmd.isOpen Then Main.BtnConnect.PerformClick()
         Main.Close()
-        Process.Start("pkill", "-f ttyTest").WaitForExit()
+        Process.Start("pkill", "-f " & Pty).WaitForExit()
         Proc.WaitForExit(5000)
     End Sub
 

@@ -3,7 +3,7 @@ Namespace SmartGen
     ''' <summary>
     ''' One configuration value on a page: its caption, a numeric editor and a value view.
     ''' CValue is the raw register value; the editor shows CValue / CNTScale with CNumPoint
-    ''' decimals between CNumMin and CNumMax.
+    ''' decimals between CNumMin and CNumMax; CRange, which names the unit, stands beside it.
     ''' </summary>
     Public Class EditConfig_
         Inherits UserControl
@@ -99,7 +99,6 @@ Namespace SmartGen
             End Get
             Set(ByVal value As String)
                 m_Unit = value
-                LblRange.Text = m_Unit & " " & m_Range
             End Set
         End Property
 
@@ -109,7 +108,7 @@ Namespace SmartGen
             End Get
             Set(ByVal value As String)
                 m_Range = value
-                LblRange.Text = m_Unit & " " & m_Range
+                LblRange.Text = m_Range
             End Set
         End Property
 

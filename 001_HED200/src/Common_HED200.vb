@@ -1003,6 +1003,11 @@ L1:
         Return Cint16(monitorValue)
     End Function
 
+    ''' <summary>A black-box sample: the signed value with no decimals, as GetMonitorValue.</summary>
+    Public Function GetMonitorValue1(ByVal monitorValue As UInt16) As String
+        Return GetMonitorValue(monitorValue)
+    End Function
+
     Public Function GetMonitorValueU(ByVal monitorValue As Integer, Optional ByVal Point As Integer = -1, Optional ByVal OnlyValue As Boolean = False) As String
         If monitorValue = 32767 And OnlyValue = False Then
             Return "++++"

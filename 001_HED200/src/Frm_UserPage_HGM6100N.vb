@@ -30,7 +30,7 @@ Partial Public Class Frm_UserPage_HGM6100N
         End If
     End Sub
 
-    Private Sub Frm_UserPage_HGM6100N_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Frm_UserPage_HGM6100N_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         '1写值    
         WriteValue()
         '2
@@ -719,6 +719,16 @@ Partial Public Class Frm_UserPage_HGM6100N
         End If
     End Sub
     Private Sub TreeView1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TreeView1.MouseMove
+    End Sub
+    Private Sub TreeView1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ' A press on a node marks the drag box that ItemDrag needs before it starts the drag.
+        dragNode = TreeView1.GetNodeAt(e.X, e.Y)
+        If dragNode Is Nothing Then
+            dragBoxFromMouseDown = Rectangle.Empty
+        Else
+            Dim dragSize As Size = SystemInformation.DragSize
+            dragBoxFromMouseDown = New Rectangle(New Point(e.X - (dragSize.Width \ 2), e.Y - (dragSize.Height \ 2)), dragSize)
+        End If
     End Sub
     Private Sub TreeView1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TreeView1.MouseUp
         dragBoxFromMouseDown = Rectangle.Empty

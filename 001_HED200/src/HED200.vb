@@ -12,8 +12,30 @@ Public Class HED200
         ' connected keeps the current values.
         If ComCmd.isOpen = False Then
             InitValue_HED200.SetInitvalue()
+            HED400.InitValue_HED300.SetInitvalue()
         End If
-        
+        ' The pages borrowed from 002 and 003 read their own part's Define module: it gets this
+        ' module's live arrays and the blocks both declare. 003's blocks HED200 lacks keep 003's
+        ' initial values.
+        HED300.Define_HED300.RealTimeData = RealTimeData
+        HED300.Define_HED300.BitData = BitData
+        HED300.Define_HED300.JZSJData = JZSJData
+        HED300.Define_HED300.BigConfig_1100 = BigConfig_1100
+        HED300.Define_HED300.BigConfig_1200 = BigConfig_1200
+        HED300.Define_HED300.BigConfig_1300 = BigConfig_1300
+        HED300.Define_HED300.BigConfig_1700 = BigConfig_1700
+        HED300.Define_HED300.BigConfig_1900 = BigConfig_1900
+        HED300.Define_HED300.BigConfig_2000 = BigConfig_2000
+        HED300.Define_HED300.BigConfig_2100 = BigConfig_2100
+        HED400.Define_HED300.RealTimeData = RealTimeData
+        HED400.Define_HED300.BitData = BitData
+        HED400.Define_HED300.JZSJData = JZSJData
+        HED400.Define_HED300.BigConfig_1100 = BigConfig_1100
+        HED400.Define_HED300.BigConfig_1200 = BigConfig_1200
+        HED400.Define_HED300.BigConfig_1300 = BigConfig_1300
+        HED400.Define_HED300.BigConfig_1900 = BigConfig_1900
+        HED400.Define_HED300.BigConfig_2000 = BigConfig_2000
+        HED400.Define_HED300.BigConfig_2100 = BigConfig_2100
     End Sub
 
     ''' <summary>
@@ -52,6 +74,7 @@ Public Class HED200
                 TV.Nodes.Add("Adjust", "模块校准")
                 With TV.Nodes("Adjust").Nodes
                     .Add("TimeAdjust", "时间通信设置")
+                    .Add("DataAdjust", "数据校准")
                 End With
 
             Case _Language.hk
@@ -80,6 +103,7 @@ Public Class HED200
                 TV.Nodes.Add("Adjust", "模塊校準")
                 With TV.Nodes("Adjust").Nodes
                     .Add("TimeAdjust", "通信設置")
+                    .Add("DataAdjust", "數據校準")
                 End With
 
             Case Else
@@ -114,6 +138,7 @@ Public Class HED200
                 TV.Nodes.Add("Adjust", "Module Calibrate")
                 With TV.Nodes("Adjust").Nodes
                     .Add("TimeAdjust", "Time & Communication")
+                    .Add("DataAdjust", "Data Calibrate")
                 End With
 
         End Select
@@ -159,13 +184,13 @@ Public Class HED200
                 ' the next access yields a fresh instance.
                 fr = Frm_Maintenance
             Case "Monitor", "Engine Status"
-                fr = Frm_GensState
+                fr = New Frm_GensState
             Case "History"
                 fr = Frm_Event
             Case "BlackBox"
                 fr = Frm_DataAnalysis
             Case "Adjust", "TimeAdjust"
-                fr = Frm_Calibrate_DateTime
+                fr = New Frm_Calibrate_DateTime
             Case "DataAdjust"
                 fr = Frm_Calibrate_VoltCurrent
         End Select
@@ -174,7 +199,6 @@ Public Class HED200
         End If
         fr.Text = e.Node.Text
         fr.AutoScroll = True
-        fr.AutoSize = True
 
         fr.AutoSizeMode = Windows.Forms.AutoSizeMode.GrowAndShrink
         ' The page opens maximised inside the MDI frame without a control box, so the tree is the
@@ -537,8 +561,13 @@ Public Class HED200
     End Sub
 
     Private Sub LoadStringConfig(ByVal xmlDoc As XmlDocument)
-
+        ' The texts of the blocks just loaded. The Strs of the file, read after this, replace them.
+        RWWords_HED200.Get_Config_string()
     End Sub
+
+    Public Overloads Overrides Function IsControllerPassword(ByVal Password As UInt16) As Boolean
+        Return Password = ContrPassword
+    End Function
 
     Public Overloads Overrides Sub Main_Cycle()
         MyBase.Main_Cycle()

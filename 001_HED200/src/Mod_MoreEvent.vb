@@ -96,7 +96,7 @@ Module Mod_MoreEvent
                 ' A failed configuration read ends the whole read with False after resetting
                 ' WorkNum and the read flag and hiding the progress bar.
                 WorkNum = 0
-                ComCmd.ReadEventLog = False
+                ComCmd.ReadMoreEventLog_Big = False
                 ProgressBar.Visible = False
 
                 MsgBox(Info(ParaSet_HED200.info_Text.读历史记录失败), vbInformation, Info(ParaSet_HED200.info_Text.提示))
@@ -105,7 +105,7 @@ Module Mod_MoreEvent
             '延时定时
             If Not BigConfig_1900.ReadModValue(-1) Then
                 WorkNum = 0
-                ComCmd.ReadEventLog = False
+                ComCmd.ReadMoreEventLog_Big = False
                 ProgressBar.Visible = False
 
                 MsgBox(Info(ParaSet_HED200.info_Text.读历史记录失败), vbInformation, Info(ParaSet_HED200.info_Text.提示))
@@ -114,7 +114,7 @@ Module Mod_MoreEvent
             '模拟量传感器设置
             If Not BigConfig_2100.ReadModValue(-1) Then
                 WorkNum = 0
-                ComCmd.ReadEventLog = False
+                ComCmd.ReadMoreEventLog_Big = False
                 ProgressBar.Visible = False
 
                 MsgBox(Info(ParaSet_HED200.info_Text.读历史记录失败), vbInformation, Info(ParaSet_HED200.info_Text.提示))
@@ -132,7 +132,7 @@ Module Mod_MoreEvent
                 ' at 30002 + 248 = 30250.
                 If Not ReadWriteData(ModAddr, 3, MoreEventAddr + 2 + inNum * n, 4, 0) Then Return False
 
-                ProgressBar.Value = 40 + 10 * (n + 1)
+                ProgressBar.Value = 40 + 50 * (n + 1) \ tackEventPoint
                 controlWorde = InData(0)
                 controlByte = CType(controlWorde \ 256, UInt16)  '较高字节
                 ' The event code is the low byte of the first word, so 0x0216 gives 22.

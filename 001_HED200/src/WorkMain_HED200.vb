@@ -672,6 +672,8 @@ WR_Password_RestoreInit:
                 'Jz
             Case 9 'More_Jz_Data
                 If ComCmd.WriteJZData = 0 Then Exit Sub
+                ' 003's Frm_Calibrate_DateTime fills 003's buffer.
+                If TypeOf fr Is Frm_Calibrate_DateTime Then JZDataBuf = HED400.Define_HED300.JZDataBuf
                 i = ReadModulePassword()
                 If i = 0 Then
                     ComCmd.WriteJZData = 0

@@ -23,6 +23,8 @@ Partial Class DefinePage_HGM6100N
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel
+        Me.TableLayoutPanel4 = New System.Windows.Forms.TableLayoutPanel
+        Me.TableLayoutPanel5 = New System.Windows.Forms.TableLayoutPanel
         Me.Panel1 = New System.Windows.Forms.Panel
         Me.TableLayoutPanel3 = New System.Windows.Forms.TableLayoutPanel
         Me.TableLayoutPanel2 = New System.Windows.Forms.TableLayoutPanel
@@ -58,6 +60,30 @@ Partial Class DefinePage_HGM6100N
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
         Me.TableLayoutPanel1.Size = New System.Drawing.Size(393, 140)
         Me.TableLayoutPanel1.TabIndex = 9
+        Me.TableLayoutPanel1.Controls.Add(Me.TableLayoutPanel4, 1, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.TableLayoutPanel5, 1, 1)
+        '
+        'TableLayoutPanel4
+        '
+        Me.TableLayoutPanel4.AllowDrop = True
+        Me.TableLayoutPanel4.ColumnCount = 1
+        Me.TableLayoutPanel4.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TableLayoutPanel4.Margin = New System.Windows.Forms.Padding(0)
+        Me.TableLayoutPanel4.Name = "TableLayoutPanel4"
+        Me.TableLayoutPanel4.RowCount = 2
+        Me.TableLayoutPanel4.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
+        Me.TableLayoutPanel4.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
+        '
+        'TableLayoutPanel5
+        '
+        Me.TableLayoutPanel5.AllowDrop = True
+        Me.TableLayoutPanel5.ColumnCount = 1
+        Me.TableLayoutPanel5.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TableLayoutPanel5.Margin = New System.Windows.Forms.Padding(0)
+        Me.TableLayoutPanel5.Name = "TableLayoutPanel5"
+        Me.TableLayoutPanel5.RowCount = 2
+        Me.TableLayoutPanel5.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
+        Me.TableLayoutPanel5.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
         '
         'Panel1
         '
@@ -229,5 +255,7 @@ Partial Class DefinePage_HGM6100N
     Friend WithEvents PicNewPage As System.Windows.Forms.PictureBox
     Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents TableLayoutPanel3 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel4 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel5 As System.Windows.Forms.TableLayoutPanel
 
 End Class

@@ -30,6 +30,7 @@ Public NotInheritable Class ControllerLink
         Loop
         Threading.Thread.Sleep(1500)
         Common.ComCmd = New Common.Commands
+        Common.Current = Nothing
         Common.COM = New IO.Ports.SerialPort
         Main = New FrmMain
         Main.Show()
@@ -56,7 +57,9 @@ Public NotInheritable Class ControllerLink
     Private Sub CloseBoxes_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles CloseBoxes.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
             If f.GetType().Name.Contains("MessageBox") Then
-                Messages.Add(String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text)))
+                ' Mono's message box draws its text and keeps it in a field of its own.
+                Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Messages.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))
                 f.Close()
             End If
         Next

@@ -8,11 +8,6 @@ Public Class HED400Tests
     ' The controller's password equals the program's, so a write asks for none.
     Private Const Pw As String = "1001 318" & vbLf
 
-    ' A new main window must not hand the last test's module its tree (see the report on ControllerLink).
-    Public Sub New()
-        Common.Current = Nothing
-    End Sub
-
     <Fact>
     Public Sub ReadConfigurationFillsTheBlocksFromTheController()
         Using link As New ControllerLink("HED400", "1100 55" & vbLf & "1305 77" & vbLf)

@@ -53,6 +53,35 @@ Public NotInheritable Class ControllerLink
         Loop
     End Sub
 
+    ' The page the tree node opens, as the user opens it.
+    Public Function Open(ByVal node As String) As Form
+        Main.TreeView1.SelectedNode = Main.TreeView1.Nodes.Find(node, True)(0)
+        Return Common.fr
+    End Function
+
+    Public Sub Read()
+        Main.BtnRead.PerformClick()
+        CycleUntil(Function() Not Common.ComCmd.RConfig)
+    End Sub
+
+    ' Write configuration; a password dialog gets the typed answers in turn, Nothing or none left: Cancel.
+    Public Sub Write(ByVal ParamArray typed() As String)
+        Dim answers As New Queue(Of String)(typed)
+        Using t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   Dim dlg As InPW = Application.OpenForms.OfType(Of InPW).FirstOrDefault()
+                                   If dlg Is Nothing Then Return
+                                   Dim answer As String = If(answers.Count > 0, answers.Dequeue(), Nothing)
+                                   If answer Is Nothing Then dlg.BtnCancel.PerformClick() : Return
+                                   dlg.TxtPassword.Text = answer
+                                   dlg.BtnOK.PerformClick()
+                               End Sub
+            t.Start()
+            Main.BtnWrite.PerformClick()
+            CycleUntil(Function() Not Common.ComCmd.WConfig)
+        End Using
+    End Sub
+
     ' Message boxes the cycle shows are noted and closed.
     Private Sub CloseBoxes_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles CloseBoxes.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()

@@ -21,11 +21,11 @@ Public Class HED400Tests
     <Fact>
     Public Sub ReadThenWriteConfigurationCarriesAPageEditToTheController()
         Using link As New ControllerLink("HED400", Pw & "1717 77" & vbLf)
-            Dim page As Frm_Press = Open(link, "Press")
-            Read(link)
+            Dim page As Frm_Press = link.Open("Press")
+            link.Read()
             Assert.Equal(77L, page.EditConfig_2.CValue)
             page.EditConfig_2.CValue = 88
-            Write(link)
+            link.Write()
             Assert.Equal(88US, Regs(link, 1717, 1)(0))
         End Using
     End Sub
@@ -33,12 +33,12 @@ Public Class HED400Tests
     <Fact>
     Public Sub WriteWithAnotherControllerPasswordNeedsThatPasswordTyped()
         Using link As New ControllerLink("HED400", "1001 1234" & vbLf & "1717 77" & vbLf)
-            Dim page As Frm_Press = Open(link, "Press")
-            Read(link)
+            Dim page As Frm_Press = link.Open("Press")
+            link.Read()
             page.EditConfig_2.CValue = 88
-            Write(link, "318", Nothing)     ' the program's own password, then Cancel
+            link.Write("318", Nothing)     ' the program's own password, then Cancel
             Assert.Equal(77US, Regs(link, 1717, 1)(0))
-            Write(link, "1234")
+            link.Write("1234")
             Assert.Equal(88US, Regs(link, 1717, 1)(0))
         End Using
     End Sub
@@ -48,14 +48,14 @@ Public Class HED400Tests
         Dim dir As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
         Try
             Using link As New ControllerLink("HED400", "")
-                Dim page As Frm_SPN = Open(link, "SPN1")
+                Dim page As Frm_SPN = link.Open("SPN1")
                 page.TextBox1.Text = "100000"
                 page.TextBox2.Text = "Oil"
                 Assert.True(Common.Current.SaveFile(Path.Combine(dir, "a.hgm")))
                 page.TextBox1.Text = "5"
                 page.TextBox2.Text = "Gas"
-                page = Open(link, "SPN2")
-                page = Open(link, "SPN1")       ' leaving the page stores 5 and Gas
+                page = link.Open("SPN2")
+                page = link.Open("SPN1")       ' leaving the page stores 5 and Gas
                 Assert.Equal("Gas", page.TextBox2.Text)
                 Assert.True(Common.Current.LoadFile(Path.Combine(dir, "a.hgm")))
                 Assert.Equal("100000", page.TextBox1.Text)
@@ -76,7 +76,7 @@ Public Class HED400Tests
     <Fact>
     Public Sub MonitorPageShowsTheControllerReadings()
         Using link As New ControllerLink("HED400", "100 1500" & vbLf & "103 245" & vbLf & "104 32767" & vbLf)
-            Dim page As Frm_GensState = Open(link, "Engine Status")
+            Dim page As Frm_GensState = link.Open("Engine Status")
             link.CycleUntil(Function() page.LblV_11.Text.StartsWith("1500 r/min") AndAlso page.LblV_13.Text = "24.5 V", 15)
             Assert.Equal("++++ V", page.LblV_12.Text)    ' 32767: no reading
         End Using
@@ -85,15 +85,15 @@ Public Class HED400Tests
     <Fact>
     Public Sub SpnCodeAndNameAreWrittenAndReadBack()
         Using link As New ControllerLink("HED400", Pw)
-            Dim page As Frm_SPN = Open(link, "SPN1")
-            Read(link)
+            Dim page As Frm_SPN = link.Open("SPN1")
+            link.Read()
             page.TextBox1.Text = "100000"
             page.TextBox2.Text = "Oil"
-            Write(link)
+            link.Write()
             Assert.Equal(New UShort() {34464, 1, &H4F69, &H6C20}, Regs(link, 3500, 2).Concat(Regs(link, 3517, 2)))
             page.TextBox1.Text = "5"
             page.TextBox2.Text = "Gas"
-            Read(link)
+            link.Read()
             Assert.Equal("100000", page.TextBox1.Text)
             Assert.Equal("Oil", page.TextBox2.Text)
         End Using
@@ -102,7 +102,7 @@ Public Class HED400Tests
     <Fact>
     Public Sub RunTimeIsWrittenAndShown()
         Using link As New ControllerLink("HED400", Pw)
-            Dim page As Frm_Calibrate_DateTime = Open(link, "TimeAdjust")
+            Dim page As Frm_Calibrate_DateTime = link.Open("TimeAdjust")
             link.CycleUntil(Function() page.RuntimeSet_Command.Enabled)
             page.NumericUpDown5.Value = 1234
             page.NumericUpDown6.Value = 5
@@ -115,7 +115,7 @@ Public Class HED400Tests
     <Fact>
     Public Sub DateAndTimeAreWritten()
         Using link As New ControllerLink("HED400", Pw)
-            Dim page As Frm_Calibrate_DateTime = Open(link, "TimeAdjust")
+            Dim page As Frm_Calibrate_DateTime = link.Open("TimeAdjust")
             link.CycleUntil(Function() page.TimeSet_Command.Enabled)
             page.DateTimePicker1.Value = #3/15/2024#
             page.DateTimePicker2.Value = #3/15/2024 10:20:30 AM#
@@ -127,7 +127,7 @@ Public Class HED400Tests
     <Fact>
     Public Sub CommunicationSettingsAreWritten()
         Using link As New ControllerLink("HED400", Pw)
-            Dim page As Frm_Calibrate_DateTime = Open(link, "TimeAdjust")
+            Dim page As Frm_Calibrate_DateTime = link.Open("TimeAdjust")
             link.CycleUntil(Function() page.Button16.Enabled)
             page.ComboBox3.SelectedIndex = 2
             Click(link, page.Button16)
@@ -140,7 +140,7 @@ Public Class HED400Tests
     <Fact>
     Public Sub BatteryFactorIsWrittenAndOneOutOfRangeRefused()
         Using link As New ControllerLink("HED400", Pw & "103 245" & vbLf & "3030 1000" & vbLf)
-            Dim page As Frm_Calibrate_VoltCurrent = Open(link, "DataAdjust")
+            Dim page As Frm_Calibrate_VoltCurrent = link.Open("DataAdjust")
             link.CycleUntil(Function() page.Btn_21.Enabled AndAlso page.LblV_21.Text = "24.5" AndAlso Define_HED300.JZSJData(30) = 1000)
             Dim ticked As Date = Now.AddSeconds(1)
             link.CycleUntil(Function() Now > ticked)      ' a page tick takes the factor in
@@ -159,7 +159,7 @@ Public Class HED400Tests
     <Fact>
     Public Sub Sensor3TypeIsWritten()
         Using link As New ControllerLink("HED400", Pw)
-            Dim page As Frm_Calibrate_VoltCurrent = Open(link, "DataAdjust")
+            Dim page As Frm_Calibrate_VoltCurrent = link.Open("DataAdjust")
             page.RadioButton14.PerformClick()           ' current
             Click(link, page.Button31)
             Assert.Equal(2US, Regs(link, 1431, 1)(0))
@@ -169,11 +169,11 @@ Public Class HED400Tests
     <Fact>
     Public Sub PictureIsWrittenWithTheConfiguration()
         Using link As New ControllerLink("HED400", Pw)
-            Dim page As Frm_DownLoadPic = Open(link, "Picture")
+            Dim page As Frm_DownLoadPic = link.Open("Picture")
             page.PictureBox1.Image = New Bitmap(480, 272)
             page.Button4.PerformClick()
             Assert.True(Common.ComCmd.WritePicture)
-            Write(link)
+            link.Write()
             Assert.False(Common.ComCmd.WritePicture)
             Assert.False(Common.ComData_Err)            ' the last picture frame was answered
         End Using
@@ -190,35 +190,6 @@ Public Class HED400Tests
                 Assert.True(Common_HED300.ReadWriteData(Common.ModAddr, 1, coil, 1))
                 Assert.Equal(If(coil = 15002, 1US, 0US), Define_HED300.RealTimeData(0))
             Next
-        End Using
-    End Sub
-
-    ' The page the tree node opens, as the user opens it.
-    Private Shared Function Open(ByVal link As ControllerLink, ByVal node As String) As Form
-        link.Main.TreeView1.SelectedNode = link.Main.TreeView1.Nodes.Find(node, True)(0)
-        Return Common.fr
-    End Function
-
-    Private Shared Sub Read(ByVal link As ControllerLink)
-        link.Main.BtnRead.PerformClick()
-        link.CycleUntil(Function() Not Common.ComCmd.RConfig)
-    End Sub
-
-    ' Write configuration; a password dialog gets the typed answers in turn, Nothing or none left: Cancel.
-    Private Shared Sub Write(ByVal link As ControllerLink, ByVal ParamArray typed() As String)
-        Dim answers As New Queue(Of String)(typed)
-        Using t As New Timer With {.Interval = 200}
-            AddHandler t.Tick, Sub()
-                                   Dim dlg As InPW = Application.OpenForms.OfType(Of InPW).FirstOrDefault()
-                                   If dlg Is Nothing Then Return
-                                   Dim answer As String = If(answers.Count > 0, answers.Dequeue(), Nothing)
-                                   If answer Is Nothing Then dlg.BtnCancel.PerformClick() : Return
-                                   dlg.TxtPassword.Text = answer
-                                   dlg.BtnOK.PerformClick()
-                               End Sub
-            t.Start()
-            link.Main.BtnWrite.PerformClick()
-            link.CycleUntil(Function() Not Common.ComCmd.WConfig)
         End Using
     End Sub
 

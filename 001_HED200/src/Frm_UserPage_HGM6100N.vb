@@ -23,9 +23,9 @@ Partial Public Class Frm_UserPage_HGM6100N
             ' Re-enabling reloads the layout from the config list, and starts Timer1 for one more
             ' rebuild on its first tick.
             If Define_HED200.ReadValueFlag = True Then ReadValue(Me.FlowLayoutPanel2, 1) : Me.Timer1.Enabled = True
-        Else
+        ElseIf Define_HED200.ReadValueFlag = False Then
             ' Disabling the form commits the current pages to the config list, the same as closing
-            ' it.
+            ' it, unless the list has just been read or loaded.
             WriteValue()
         End If
     End Sub

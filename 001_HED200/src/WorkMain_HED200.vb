@@ -784,7 +784,8 @@ WR_Password_RestoreInit:
                     ' at 20000 to 20003: Chinese characters, other Chinese characters, other
                     ' ASCII, then labels. The loops below index InData with the same running
                     ' offsets.
-                    If Not ReadWriteData(ModAddr, 3, 20004, CUShort(ZK.ZK_Num_HZ + ZK.ZK_Num_OHZ + ZK.ZK_Num_OASC + ZK.ZK_Num_Label), 0) Then
+                    ' An empty table has nothing to read.
+                    If ZK.ZK_Num_HZ + ZK.ZK_Num_OHZ + ZK.ZK_Num_OASC + ZK.ZK_Num_Label > 0 AndAlso Not ReadWriteData(ModAddr, 3, 20004, CUShort(ZK.ZK_Num_HZ + ZK.ZK_Num_OHZ + ZK.ZK_Num_OASC + ZK.ZK_Num_Label), 0) Then
                         WorkNum = 0
                         Exit Sub
                     End If

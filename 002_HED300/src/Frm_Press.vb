@@ -52,8 +52,7 @@ Public Class Frm_Press
     End Sub
 
     Private Sub WriteValue()
-        ' With no selection, SelectedIndex is -1, and CUShort throws; nothing here catches it.
-        Define_HED300.BigConfig_1300.ConfigList(86).IndataValue = CUShort(Me.ComboBox1.SelectedIndex)
+        If Me.ComboBox1.SelectedIndex >= 0 Then Define_HED300.BigConfig_1300.ConfigList(86).IndataValue = CUShort(Me.ComboBox1.SelectedIndex)
         Define_HED300.BigConfig_1300.ConfigList(87).IndataValue = CUShort(Me.EditConfig_1.CValue)
         Define_HED300.BigConfig_1300.ConfigList(88).IndataValue = VB.IIf(CheckBox1.Checked, 1, 0)
         Define_HED300.BigConfig_1300.ConfigList(89).IndataValue = CUShort(Me.EditConfig_2.CValue)

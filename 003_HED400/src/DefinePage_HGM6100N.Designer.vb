@@ -60,14 +60,14 @@ Partial Class DefinePage_HGM6100N
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
         Me.TableLayoutPanel1.Size = New System.Drawing.Size(393, 140)
         Me.TableLayoutPanel1.TabIndex = 9
-        Me.TableLayoutPanel1.Controls.Add(Me.TableLayoutPanel4, 1, 0)
-        Me.TableLayoutPanel1.Controls.Add(Me.TableLayoutPanel5, 1, 1)
         '
         'TableLayoutPanel4
         '
         Me.TableLayoutPanel4.AllowDrop = True
         Me.TableLayoutPanel4.ColumnCount = 1
-        Me.TableLayoutPanel4.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TableLayoutPanel4.Location = New System.Drawing.Point(200, 0)
+        Me.TableLayoutPanel4.Size = New System.Drawing.Size(120, 70)
+        Me.TableLayoutPanel4.Visible = False
         Me.TableLayoutPanel4.Margin = New System.Windows.Forms.Padding(0)
         Me.TableLayoutPanel4.Name = "TableLayoutPanel4"
         Me.TableLayoutPanel4.RowCount = 2
@@ -78,7 +78,9 @@ Partial Class DefinePage_HGM6100N
         '
         Me.TableLayoutPanel5.AllowDrop = True
         Me.TableLayoutPanel5.ColumnCount = 1
-        Me.TableLayoutPanel5.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TableLayoutPanel5.Location = New System.Drawing.Point(200, 70)
+        Me.TableLayoutPanel5.Size = New System.Drawing.Size(120, 70)
+        Me.TableLayoutPanel5.Visible = False
         Me.TableLayoutPanel5.Margin = New System.Windows.Forms.Padding(0)
         Me.TableLayoutPanel5.Name = "TableLayoutPanel5"
         Me.TableLayoutPanel5.RowCount = 2
@@ -90,6 +92,8 @@ Partial Class DefinePage_HGM6100N
         Me.Panel1.AllowDrop = True
         Me.Panel1.BackColor = System.Drawing.Color.Lime
         Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel1.Controls.Add(Me.TableLayoutPanel4)
+        Me.Panel1.Controls.Add(Me.TableLayoutPanel5)
         Me.Panel1.Controls.Add(Me.TableLayoutPanel3)
         Me.Panel1.Controls.Add(Me.TableLayoutPanel2)
         Me.Panel1.Controls.Add(Me.TableLayoutPanel1)

@@ -11,6 +11,8 @@ Public Class HED400
         MyBase.New()
         ModName = _Name
         ContrMonitorName = _Name
+        ' HED200 hands its own, shorter live arrays to this part: this module takes its own back.
+        RealTimeData = New UInt16(143) {} : BitData = New UInt16(49) {} : JZSJData = New UInt16(51) {}
         ' Initial values are applied only when the port is not open, so creating the module while
         ' connected keeps the current values.
         If ComCmd.isOpen = False Then

@@ -546,18 +546,7 @@ Public Class HED200
         End Try
     End Function
     Private Sub LoadBigConfig(ByRef BigCon As BigConfig, ByVal xmlDoc As XmlDocument)
-        Dim i As Integer = 0
-        Dim EquipNode As Xml.XmlNode = xmlDoc.SelectSingleNode("//" & BigCon.Name)
-        If EquipNode Is Nothing Then Exit Sub
-        For Each EquipChildNode As Xml.XmlNode In EquipNode.ChildNodes
-            ' Extra child elements beyond the list are ignored. If there are fewer children, the
-            ' remaining entries keep their current values.
-            If i >= BigCon.ConfigList.Count Then Exit For
-            ' A child without a Value attribute throws, and the exception reaches LoadFile's
-            ' Catch, so the load fails.
-            BigCon.ConfigList(i).IndataValue = Val(EquipChildNode.Attributes("Value").Value)
-            i = i + 1
-        Next
+        BigCon.LoadFrom(xmlDoc)
     End Sub
 
     Private Sub LoadStringConfig(ByVal xmlDoc As XmlDocument)

@@ -7,72 +7,55 @@ Imports SmartGen.Common
 ''' </summary>
 Module RWWords_HED200
 
-    Private Function WordsToString(ByVal BigCon As BigConfig, ByVal StartIndex As Integer, ByVal ModValue As Boolean) As String
-        Dim Bytes(19) As Byte
-        For i As Integer = 0 To 9
-            Dim Data As UInt16 = IIf(ModValue, BigCon.ConfigList(StartIndex + i).ModValue, BigCon.ConfigList(StartIndex + i).IndataValue)
-            Bytes(i * 2) = Data >> 8
-            Bytes(i * 2 + 1) = Data And &HFF
-        Next
-        Return System.Text.Encoding.Default.GetString(Bytes).TrimEnd(" "c, ChrW(0))
-    End Function
-
-    Private Sub StringToWords(ByVal BigCon As BigConfig, ByVal StartIndex As Integer, ByVal Str As String)
-        Dim Bytes() As Byte = System.Text.Encoding.Default.GetBytes(Str & Space(20))
-        For i As Integer = 0 To 9
-            BigCon.ConfigList(StartIndex + i).IndataValue = Bytes(i * 2) * 256 + Bytes(i * 2 + 1)
-        Next
-    End Sub
-
     ''' <summary>The texts of the values last read from the module (ModValue).</summary>
     Public Sub Get_Monitor_string()
-        Monitor_string.传感器1字符串 = WordsToString(BigConfig_1300, Config_1300.传感器1字符串1, True)
-        Monitor_string.传感器2字符串 = WordsToString(BigConfig_1300, Config_1300.传感器2字符串1, True)
-        Monitor_string.传感器3字符串 = WordsToString(BigConfig_1300, Config_1300.冷却液温度传感器字符串1, True)
-        Monitor_string.传感器4字符串 = WordsToString(BigConfig_1300, Config_1300.发动机油压传感器字符串1, True)
-        Monitor_string.维护1标签 = WordsToString(BigConfig_2100, Config_2100.维护1字符串1, True)
-        Monitor_string.维护2标签 = WordsToString(BigConfig_2100, Config_2100.维护2字符串1, True)
-        Monitor_string.维护3标签 = WordsToString(BigConfig_2100, Config_2100.维护3字符串1, True)
-        Monitor_string.维护4标签 = WordsToString(BigConfig_2100, Config_2100.维护4字符串1, True)
-        Monitor_string.维护5标签 = WordsToString(BigConfig_2100, Config_2100.维护5字符串1, True)
-        Monitor_string.输入口1字符串 = WordsToString(BigConfig_1900, Config_1900.输入口1字符串1, True)
-        Monitor_string.输入口2字符串 = WordsToString(BigConfig_1900, Config_1900.输入口2字符串1, True)
-        Monitor_string.输入口3字符串 = WordsToString(BigConfig_1900, Config_1900.输入口3字符串1, True)
-        Monitor_string.输入口4字符串 = WordsToString(BigConfig_1900, Config_1900.输入口4字符串1, True)
+        Monitor_string.传感器1字符串 = stringFromConfig(BigConfig_1300, Config_1300.传感器1字符串1, 10, False, True)
+        Monitor_string.传感器2字符串 = stringFromConfig(BigConfig_1300, Config_1300.传感器2字符串1, 10, False, True)
+        Monitor_string.传感器3字符串 = stringFromConfig(BigConfig_1300, Config_1300.冷却液温度传感器字符串1, 10, False, True)
+        Monitor_string.传感器4字符串 = stringFromConfig(BigConfig_1300, Config_1300.发动机油压传感器字符串1, 10, False, True)
+        Monitor_string.维护1标签 = stringFromConfig(BigConfig_2100, Config_2100.维护1字符串1, 10, False, True)
+        Monitor_string.维护2标签 = stringFromConfig(BigConfig_2100, Config_2100.维护2字符串1, 10, False, True)
+        Monitor_string.维护3标签 = stringFromConfig(BigConfig_2100, Config_2100.维护3字符串1, 10, False, True)
+        Monitor_string.维护4标签 = stringFromConfig(BigConfig_2100, Config_2100.维护4字符串1, 10, False, True)
+        Monitor_string.维护5标签 = stringFromConfig(BigConfig_2100, Config_2100.维护5字符串1, 10, False, True)
+        Monitor_string.输入口1字符串 = stringFromConfig(BigConfig_1900, Config_1900.输入口1字符串1, 10, False, True)
+        Monitor_string.输入口2字符串 = stringFromConfig(BigConfig_1900, Config_1900.输入口2字符串1, 10, False, True)
+        Monitor_string.输入口3字符串 = stringFromConfig(BigConfig_1900, Config_1900.输入口3字符串1, 10, False, True)
+        Monitor_string.输入口4字符串 = stringFromConfig(BigConfig_1900, Config_1900.输入口4字符串1, 10, False, True)
     End Sub
 
     ''' <summary>The texts of the configuration read or loaded (IndataValue).</summary>
     Public Sub Get_Config_string()
-        Config_string.传感器1字符串 = WordsToString(BigConfig_1300, Config_1300.传感器1字符串1, False)
-        Config_string.传感器2字符串 = WordsToString(BigConfig_1300, Config_1300.传感器2字符串1, False)
-        Config_string.传感器3字符串 = WordsToString(BigConfig_1300, Config_1300.冷却液温度传感器字符串1, False)
-        Config_string.传感器4字符串 = WordsToString(BigConfig_1300, Config_1300.发动机油压传感器字符串1, False)
-        Config_string.维护1标签 = WordsToString(BigConfig_2100, Config_2100.维护1字符串1, False)
-        Config_string.维护2标签 = WordsToString(BigConfig_2100, Config_2100.维护2字符串1, False)
-        Config_string.维护3标签 = WordsToString(BigConfig_2100, Config_2100.维护3字符串1, False)
-        Config_string.维护4标签 = WordsToString(BigConfig_2100, Config_2100.维护4字符串1, False)
-        Config_string.维护5标签 = WordsToString(BigConfig_2100, Config_2100.维护5字符串1, False)
-        Config_string.输入口1字符串 = WordsToString(BigConfig_1900, Config_1900.输入口1字符串1, False)
-        Config_string.输入口2字符串 = WordsToString(BigConfig_1900, Config_1900.输入口2字符串1, False)
-        Config_string.输入口3字符串 = WordsToString(BigConfig_1900, Config_1900.输入口3字符串1, False)
-        Config_string.输入口4字符串 = WordsToString(BigConfig_1900, Config_1900.输入口4字符串1, False)
+        Config_string.传感器1字符串 = stringFromConfig(BigConfig_1300, Config_1300.传感器1字符串1, 10, False)
+        Config_string.传感器2字符串 = stringFromConfig(BigConfig_1300, Config_1300.传感器2字符串1, 10, False)
+        Config_string.传感器3字符串 = stringFromConfig(BigConfig_1300, Config_1300.冷却液温度传感器字符串1, 10, False)
+        Config_string.传感器4字符串 = stringFromConfig(BigConfig_1300, Config_1300.发动机油压传感器字符串1, 10, False)
+        Config_string.维护1标签 = stringFromConfig(BigConfig_2100, Config_2100.维护1字符串1, 10, False)
+        Config_string.维护2标签 = stringFromConfig(BigConfig_2100, Config_2100.维护2字符串1, 10, False)
+        Config_string.维护3标签 = stringFromConfig(BigConfig_2100, Config_2100.维护3字符串1, 10, False)
+        Config_string.维护4标签 = stringFromConfig(BigConfig_2100, Config_2100.维护4字符串1, 10, False)
+        Config_string.维护5标签 = stringFromConfig(BigConfig_2100, Config_2100.维护5字符串1, 10, False)
+        Config_string.输入口1字符串 = stringFromConfig(BigConfig_1900, Config_1900.输入口1字符串1, 10, False)
+        Config_string.输入口2字符串 = stringFromConfig(BigConfig_1900, Config_1900.输入口2字符串1, 10, False)
+        Config_string.输入口3字符串 = stringFromConfig(BigConfig_1900, Config_1900.输入口3字符串1, 10, False)
+        Config_string.输入口4字符串 = stringFromConfig(BigConfig_1900, Config_1900.输入口4字符串1, 10, False)
     End Sub
 
     ''' <summary>Puts the texts of Config_string into their registers before a write.</summary>
     Public Sub Set_Config_string_Position()
-        StringToWords(BigConfig_1300, Config_1300.传感器1字符串1, Config_string.传感器1字符串)
-        StringToWords(BigConfig_1300, Config_1300.传感器2字符串1, Config_string.传感器2字符串)
-        StringToWords(BigConfig_1300, Config_1300.冷却液温度传感器字符串1, Config_string.传感器3字符串)
-        StringToWords(BigConfig_1300, Config_1300.发动机油压传感器字符串1, Config_string.传感器4字符串)
-        StringToWords(BigConfig_2100, Config_2100.维护1字符串1, Config_string.维护1标签)
-        StringToWords(BigConfig_2100, Config_2100.维护2字符串1, Config_string.维护2标签)
-        StringToWords(BigConfig_2100, Config_2100.维护3字符串1, Config_string.维护3标签)
-        StringToWords(BigConfig_2100, Config_2100.维护4字符串1, Config_string.维护4标签)
-        StringToWords(BigConfig_2100, Config_2100.维护5字符串1, Config_string.维护5标签)
-        StringToWords(BigConfig_1900, Config_1900.输入口1字符串1, Config_string.输入口1字符串)
-        StringToWords(BigConfig_1900, Config_1900.输入口2字符串1, Config_string.输入口2字符串)
-        StringToWords(BigConfig_1900, Config_1900.输入口3字符串1, Config_string.输入口3字符串)
-        StringToWords(BigConfig_1900, Config_1900.输入口4字符串1, Config_string.输入口4字符串)
+        stringToConfig(BigConfig_1300, Config_1300.传感器1字符串1, 10, Config_string.传感器1字符串)
+        stringToConfig(BigConfig_1300, Config_1300.传感器2字符串1, 10, Config_string.传感器2字符串)
+        stringToConfig(BigConfig_1300, Config_1300.冷却液温度传感器字符串1, 10, Config_string.传感器3字符串)
+        stringToConfig(BigConfig_1300, Config_1300.发动机油压传感器字符串1, 10, Config_string.传感器4字符串)
+        stringToConfig(BigConfig_2100, Config_2100.维护1字符串1, 10, Config_string.维护1标签)
+        stringToConfig(BigConfig_2100, Config_2100.维护2字符串1, 10, Config_string.维护2标签)
+        stringToConfig(BigConfig_2100, Config_2100.维护3字符串1, 10, Config_string.维护3标签)
+        stringToConfig(BigConfig_2100, Config_2100.维护4字符串1, 10, Config_string.维护4标签)
+        stringToConfig(BigConfig_2100, Config_2100.维护5字符串1, 10, Config_string.维护5标签)
+        stringToConfig(BigConfig_1900, Config_1900.输入口1字符串1, 10, Config_string.输入口1字符串)
+        stringToConfig(BigConfig_1900, Config_1900.输入口2字符串1, 10, Config_string.输入口2字符串)
+        stringToConfig(BigConfig_1900, Config_1900.输入口3字符串1, 10, Config_string.输入口3字符串)
+        stringToConfig(BigConfig_1900, Config_1900.输入口4字符串1, 10, Config_string.输入口4字符串)
     End Sub
 
     ''' <summary>Erases the font area, as WritePicture does for the logo.</summary>

@@ -196,25 +196,16 @@ Partial Public Class Frm_GensState
     ''' first, in the blocks as last read from the controller (ModValue).
     ''' </summary>
     Private Sub Get_Monitor_string()
-        Monitor_string.传感器1字符串 = ConfigString(BigConfig_1300, 28)
-        Monitor_string.传感器2字符串 = ConfigString(BigConfig_1300, 66)
-        Monitor_string.维护1标签 = ConfigString(BigConfig_2100, 10)
-        Monitor_string.维护2标签 = ConfigString(BigConfig_2100, 30)
-        Monitor_string.维护3标签 = ConfigString(BigConfig_2100, 50)
-        Monitor_string.维护4标签 = ConfigString(BigConfig_2100, 70)
-        Monitor_string.维护5标签 = ConfigString(BigConfig_2100, 90)
-        Monitor_string.输入口1字符串 = ConfigString(BigConfig_1900, 5)
-        Monitor_string.输入口2字符串 = ConfigString(BigConfig_1900, 20)
+        Monitor_string.传感器1字符串 = stringFromConfig(BigConfig_1300, 28, 10, False, True)
+        Monitor_string.传感器2字符串 = stringFromConfig(BigConfig_1300, 66, 10, False, True)
+        Monitor_string.维护1标签 = stringFromConfig(BigConfig_2100, 10, 10, False, True)
+        Monitor_string.维护2标签 = stringFromConfig(BigConfig_2100, 30, 10, False, True)
+        Monitor_string.维护3标签 = stringFromConfig(BigConfig_2100, 50, 10, False, True)
+        Monitor_string.维护4标签 = stringFromConfig(BigConfig_2100, 70, 10, False, True)
+        Monitor_string.维护5标签 = stringFromConfig(BigConfig_2100, 90, 10, False, True)
+        Monitor_string.输入口1字符串 = stringFromConfig(BigConfig_1900, 5, 10, False, True)
+        Monitor_string.输入口2字符串 = stringFromConfig(BigConfig_1900, 20, 10, False, True)
     End Sub
-
-    Private Function ConfigString(ByVal Big As BigConfig, ByVal Start As Integer) As String
-        Dim Bytes(19) As Byte
-        For i As Integer = 0 To 9
-            Bytes(2 * i) = Big.ConfigList(Start + i).ModValue >> 8
-            Bytes(2 * i + 1) = Big.ConfigList(Start + i).ModValue And &HFF
-        Next
-        Return System.Text.Encoding.Default.GetString(Bytes).TrimEnd(" "c, ChrW(0))
-    End Function
 
     Private Sub Linguister()
         If Common.Language = Common._Language.Chinese Then

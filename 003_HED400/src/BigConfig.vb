@@ -20,6 +20,25 @@ Public Class BigConfig
         Next
     End Sub
 
+    ''' <summary>
+    ''' Takes IndataValue from the element of the .hgm file named like the block, one child a
+    ''' register in order; a file without that element leaves the block as it is.
+    ''' </summary>
+    Public Sub LoadFrom(ByVal xmlDoc As Xml.XmlDocument)
+        Dim i As Integer = 0
+        Dim EquipNode As Xml.XmlNode = xmlDoc.SelectSingleNode("//" & Name)
+        If EquipNode Is Nothing Then Exit Sub
+        For Each EquipChildNode As Xml.XmlNode In EquipNode.ChildNodes
+            ' Extra child elements beyond the list are ignored. If there are fewer children, the
+            ' remaining entries keep their current values.
+            If i >= ConfigList.Count Then Exit For
+            ' A child without a Value attribute throws, and the exception reaches LoadFile's
+            ' Catch, so the load fails.
+            ConfigList(i).IndataValue = Val(EquipChildNode.Attributes("Value").Value)
+            i = i + 1
+        Next
+    End Sub
+
     ''' <summary>Reads the block into IndataValue (count -1: the whole block).</summary>
     Public Function ReadConfig(Optional ByVal count As Integer = -1) As Boolean
         Return Read(count, False)

@@ -178,7 +178,7 @@ Public Class HED400
 
             ' A block missing from the file keeps its current values.
             For Each big As BigConfig In Blocks()
-                LoadBigConfig(big, doc)
+                big.LoadFrom(doc)
             Next
 
             ' A file without a full picture leaves the picture unloaded.
@@ -227,17 +227,6 @@ Public Class HED400
             doc = Nothing
         End Try
     End Function
-
-    Private Sub LoadBigConfig(ByRef BigCon As BigConfig, ByVal xmlDoc As XmlDocument)
-        Dim i As Integer = 0
-        Dim EquipNode As Xml.XmlNode = xmlDoc.SelectSingleNode("//" & BigCon.Name)
-        If EquipNode Is Nothing Then Exit Sub
-        For Each EquipChildNode As Xml.XmlNode In EquipNode.ChildNodes
-            If i >= BigCon.ConfigList.Count Then Exit For
-            BigCon.ConfigList(i).IndataValue = Val(EquipChildNode.Attributes("Value").Value)
-            i = i + 1
-        Next
-    End Sub
 
     Public Overloads Overrides Sub Main_Cycle()
         MyBase.Main_Cycle()

@@ -6,11 +6,11 @@ Imports SmartGen.Common
 ''' </summary>
 Friend Module RWWords_HED300
 
-    ''' <summary>The text held in Count registers of Big from index Start.</summary>
-    Public Function stringFromConfig(ByVal Big As BigConfig, ByVal Start As Integer, ByVal Count As Integer, ByVal LowByteFirst As Boolean) As String
+    ''' <summary>The text held in Count registers of Big from index Start (their ModValue when FromModValue).</summary>
+    Public Function stringFromConfig(ByVal Big As BigConfig, ByVal Start As Integer, ByVal Count As Integer, ByVal LowByteFirst As Boolean, Optional ByVal FromModValue As Boolean = False) As String
         Dim bytes(Count * 2 - 1) As Byte
         For i As Integer = 0 To Count - 1
-            Dim v As UShort = Big.ConfigList(Start + i).IndataValue
+            Dim v As UShort = IIf(FromModValue, Big.ConfigList(Start + i).ModValue, Big.ConfigList(Start + i).IndataValue)
             bytes(i * 2) = IIf(LowByteFirst, v And &HFF, v >> 8)
             bytes(i * 2 + 1) = IIf(LowByteFirst, v >> 8, v And &HFF)
         Next

@@ -82,6 +82,15 @@ Public NotInheritable Class ControllerLink
         End Using
     End Sub
 
+    ' A number typed into a row's editor as a user types it, then the box left.
+    Public Sub Type(ByVal row As EditConfig_, ByVal text As String)
+        Dim box As NumericUpDown = row.Controls.OfType(Of NumericUpDown)().Single()
+        Assert.True(box.Visible)
+        box.Focus()
+        box.Text = text
+        Main.TreeView1.Focus()
+    End Sub
+
     ' Message boxes the cycle shows are noted and closed.
     Private Sub CloseBoxes_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles CloseBoxes.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()

@@ -63,14 +63,14 @@ Public Class HED200Tests
 
     <Fact>
     Public Sub WriteWithAnotherControllerPasswordNeedsThatPasswordTyped()
-        Using link As New ControllerLink("HED200", Seed(66, 15) & Seed(1202, 1234) & Seed(1100, 600))
-            Dim page As Frm_ACVolt = link.Open("Engine")
+        Using link As New ControllerLink("HED200", Seed(66, 15) & Seed(1202, 1234))
             link.Read()
-            page.EditConfig_15.CValue = 777
+            Dim page As Frm_Module = link.Open("Module")
+            link.Type(page.EditConfig_3, "9")     ' Contrast
             link.Write("318", Nothing)     ' the program's own password stays refused, then Cancel
-            Assert.Equal(600US, Regs(link, 1100, 1)(0))
+            Assert.Equal(0US, Regs(link, 1205, 1)(0))
             link.Write("1234")
-            Assert.Equal(777US, Regs(link, 1100, 1)(0))
+            Assert.Equal(9US, Regs(link, 1205, 1)(0))
         End Using
     End Sub
 

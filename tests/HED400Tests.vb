@@ -31,11 +31,24 @@ Public Class HED400Tests
     End Sub
 
     <Fact>
+    Public Sub AdjustSpeedRowIsTypedAndWritten()
+        Using link As New ControllerLink("HED400", Pw)
+            link.Read()
+            Dim page As Frm_AdjSpeed = link.Open("AdjSpeed")
+            page.CheckBox3.Checked = True               ' 调速
+            link.Type(page.EditConfig_1, "50")          ' 调速步长, shown as a view row
+            Assert.DoesNotContain("CView", page.EditConfig_1.Controls.OfType(Of Label).Select(Function(l) l.Text))
+            link.Write()
+            Assert.Equal(New UShort() {1, 50}, {Regs(link, 1200, 1)(0), Regs(link, 1212, 1)(0)})
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub WriteWithAnotherControllerPasswordNeedsThatPasswordTyped()
         Using link As New ControllerLink("HED400", "1001 1234" & vbLf & "1717 77" & vbLf)
             Dim page As Frm_Press = link.Open("Press")
             link.Read()
-            page.EditConfig_2.CValue = 88
+            link.Type(page.EditConfig_2, "88")
             link.Write("318", Nothing)     ' the program's own password, then Cancel
             Assert.Equal(77US, Regs(link, 1717, 1)(0))
             link.Write("1234")
@@ -79,6 +92,7 @@ Public Class HED400Tests
             Dim page As Frm_GensState = link.Open("Engine Status")
             link.CycleUntil(Function() page.LblV_11.Text.StartsWith("1500 r/min") AndAlso page.LblV_13.Text = "24.5 V", 15)
             Assert.Equal("++++ V", page.LblV_12.Text)    ' 32767: no reading
+            Assert.Equal({page.Label5.Top, page.Label8.Top}, {page.LblV_14.Top, page.LblV_15.Top})   ' each caption beside its value
         End Using
     End Sub
 

@@ -22,7 +22,7 @@ Namespace SmartGen
         Public Event CValueChange(ByVal sender As Object, ByVal e As EventArgs)
 
         Private ReadOnly LblName As New Label With {.AutoSize = False, .Width = 200, .Dock = DockStyle.Left, .TextAlign = ContentAlignment.MiddleLeft}
-        Private ReadOnly NumEdit As New NumericUpDown With {.Width = 100, .Dock = DockStyle.Left, .Maximum = Decimal.MaxValue, .Minimum = Decimal.MinValue}
+        Private ReadOnly NumEdit As New NumberBox With {.Width = 100, .Dock = DockStyle.Left, .Maximum = Decimal.MaxValue, .Minimum = Decimal.MinValue}
         Private ReadOnly LblRange As New Label With {.AutoSize = False, .Width = 150, .Dock = DockStyle.Left, .TextAlign = ContentAlignment.MiddleLeft}
         Private ReadOnly LblView As New Label With {.AutoSize = False, .Dock = DockStyle.Fill, .TextAlign = ContentAlignment.MiddleLeft}
         Private m_Value As Long
@@ -117,7 +117,7 @@ Namespace SmartGen
                 Return m_View
             End Get
             Set(ByVal value As String)
-                m_View = value
+                m_View = IIf(value = NameOf(CView), "", value)    ' the designers fill in the property's name
                 ShowValue()
             End Set
         End Property
@@ -128,10 +128,15 @@ Namespace SmartGen
             End Get
             Set(ByVal value As CVType)
                 m_Style = value
-                NumEdit.Visible = value <> CVType.CView And value <> CVType.CText
                 ShowValue()
             End Set
         End Property
+
+        ' A narrow row gives its caption what the editor and the range leave.
+        Protected Overrides Sub OnLayout(ByVal e As LayoutEventArgs)
+            LblName.Width = Math.Max(0, Math.Min(200, Width - NumEdit.Width - 120))
+            MyBase.OnLayout(e)
+        End Sub
 
         Private Sub ShowValue()
             Showing = True
@@ -146,6 +151,19 @@ Namespace SmartGen
                 LblView.Text = ""
             End If
         End Sub
+
+        ''' <summary>
+        ''' Mono's NumericUpDown marks the text it sets itself and clears the mark when the text
+        ''' changes; when the text stays the same the mark stays, and the next typed number is not
+        ''' taken in. The mark is cleared after each such update.
+        ''' </summary>
+        Private Class NumberBox
+            Inherits NumericUpDown
+            Protected Overrides Sub UpdateEditText()
+                MyBase.UpdateEditText()
+                ChangingText = False
+            End Sub
+        End Class
 
         Private Sub NumEdit_ValueChanged(ByVal sender As Object, ByVal e As EventArgs)
             If Showing Then Exit Sub

@@ -37,14 +37,14 @@ Namespace SmartGen
         Public Sub New()
             Text = "Controller"
             IsMdiContainer = True
-            Size = New Size(1100, 760)
+            Size = New Size(1240, 800)
             CmbModule.Items.AddRange(New Object() {"HED200", "HED400"})
             CmbBaud.Items.AddRange(New Object() {2400, 4800, 9600, 19200, 38400, 57600, 115200})
             CmbBaud.SelectedItem = Common._BaudRate
             CmbStopBits.Items.AddRange(New Object() {StopBits.One, StopBits.Two})
             CmbStopBits.SelectedItem = Common._StopBits
-            CmbLanguage.Items.AddRange(New Object() {Common._Language.简体中文, Common._Language.繁體中文, Common._Language.English})
-            CmbLanguage.SelectedItem = Common.Language
+            CmbLanguage.Items.AddRange(New Object() {"简体中文", "繁體中文", "English"})
+            CmbLanguage.SelectedIndex = Common.Language
             Bar.Controls.AddRange(New Control() {CmbModule, TxtPort, CmbBaud, CmbStopBits, NumAddr, BtnConnect,
                 BtnRead, BtnWrite, BtnOpen, BtnSave, CmbLanguage, NumRemote, BtnRemote})
             StatusBar.Controls.AddRange(New Control() {Progress, BtnStop, LblState})
@@ -78,7 +78,7 @@ Namespace SmartGen
         End Sub
 
         Private Sub CmbLanguage_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CmbLanguage.SelectedIndexChanged
-            Common.Language = CmbLanguage.SelectedItem
+            Common.Language = CmbLanguage.SelectedIndex
             If Common.Current IsNot Nothing Then Common.Current.LoadTree(TreeView1)
         End Sub
 

@@ -114,15 +114,35 @@ Public Class HED200Tests
     End Sub
 
     <Fact>
-    Public Sub PressPageReadsAndWritesItsEntries()
-        ' Read first: until then the page's unit entry (1386) holds 30 from HED200's initial values, no unit of its list.
-        Using link As New ControllerLink("HED200", Base & Seed(1386, 1, 77))
+    Public Sub PressPageEditsTheOilPressureSensor()
+        ' From 1414 on: type 1 (pressure sensor), curve, open action, unit, high warning on, at 77.
+        ' 1386-1395 are the coolant sensor's low warning and sensor 3's curve points.
+        Dim coolant() As Integer = Enumerable.Range(1, 10).ToArray()
+        Using link As New ControllerLink("HED200", Base & Seed(1414, 1, 0, 0, 0, 1, 77) & Seed(1386, coolant))
             link.Read()
-            Dim page As HED300.Frm_Press = link.Open("Press")
+            Dim page As Frm_Press = link.Open("Press")
+            Assert.Equal(3, page.ComboBox1.Items.Count)
+            Assert.Equal(1, page.ComboBox1.SelectedIndex)
             Assert.Equal(77L, page.EditConfig_1.CValue)
             page.EditConfig_1.CValue = 88
             link.Write()
-            Assert.Equal(88US, Regs(link, 1387, 1)(0))
+            Assert.Equal(88US, Regs(link, 1419, 1)(0))
+            Assert.Equal(coolant.Select(Function(v) CUShort(v)), Regs(link, 1386, 10))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TimePageShowsAndSetsTheRunHours()
+        ' JianKongAddr 15: run hours low word at 16, high word at 17 (70000 = 65536 + 4464), battery at 18.
+        Using link As New ControllerLink("HED200", Base & Seed(16, 4464, 1, 245) & Seed(172, 7))
+            Dim page As HED400.Frm_Calibrate_DateTime = link.Open("TimeAdjust")
+            link.CycleUntil(Function() page.LblV_21.Text = "70000")
+            page.NumericUpDown5.Value = 100
+            page.RuntimeSet_Command.PerformClick()
+            link.CycleUntil(Function() Common.ComCmd.WriteJZData = 0)
+            Assert.Equal(New UShort() {100, 0, 245}, Regs(link, 16, 3))
+            Assert.Equal(7US, Regs(link, 172, 1)(0))
+            link.CycleUntil(Function() page.LblV_21.Text = "100")
         End Using
     End Sub
 

@@ -16,17 +16,7 @@ Module Define_HED200
     ''' </summary>
     Public SoftPassword As UInt16 = &H13E
     Public IFWritePassword As Boolean
-    ''' <summary>
-    ''' One flag with 002's Define_HED300, which 002's Frm_Press reads when this module toggles it.
-    ''' </summary>
-    Public Property ReadValueFlag As Boolean
-        Get
-            Return HED300.Define_HED300.ReadValueFlag
-        End Get
-        Set(ByVal value As Boolean)
-            HED300.Define_HED300.ReadValueFlag = value
-        End Set
-    End Property
+    Public ReadValueFlag As Boolean = False
     Public SensorIndex As UInt16 = 0
     ''' <summary>
     ''' This array starts unallocated and stays Nothing until a ReDim or an assignment gives it a

@@ -1,6 +1,6 @@
 ''' <summary>
-''' The page of programmable sensor 1 or 2 or of the coolant sensor (Frm_Level; SensorIndex 0, 1
-''' or 2, set before the page is created):
+''' The page of programmable sensor 1 or 2, of the coolant sensor (Frm_Level) or of the oil
+''' pressure sensor (Frm_Press); SensorIndex 0, 1, 2 or 3, set before the page is created:
 ''' its 38 entries of block 1300 from offset 38 * SensorIndex, its six shutdown entries from
 ''' offset 152 + 6 * SensorIndex and its alarm range at 176 + SensorIndex. The name text goes
 ''' through Config_string.
@@ -33,6 +33,8 @@ Public Class Frm_Sensor_6_10
             Common_HED200.AddComboItem(ComboBox1, ParaSet_HED200.SensorType_C, ParaSet_HED200.SensorType_TW, ParaSet_HED200.SensorType_E)
         ElseIf Index = 2 Then
             Common_HED200.AddComboItem(ComboBox1, ParaSet_HED200.SensorType1_C, ParaSet_HED200.SensorType1_TW, ParaSet_HED200.SensorType1_E)
+        ElseIf Index = 3 Then
+            Common_HED200.AddComboItem(ComboBox1, ParaSet_HED200.SensorType2_C, ParaSet_HED200.SensorType2_TW, ParaSet_HED200.SensorType2_E)
         Else
             Common_HED200.AddComboItem(ComboBox1, ParaSet_HED200.SensorTypeA_C, ParaSet_HED200.SensorTypeA_TW, ParaSet_HED200.SensorTypeA_E)
         End If
@@ -79,7 +81,7 @@ Public Class Frm_Sensor_6_10
             EditConfig_9.CValue = Define_HED200.BigConfig_1300.ConfigList(6 * Index + Config_1300.传感器1低停机设置).IndataValue
             EditConfig_10.CValue = Define_HED200.BigConfig_1300.ConfigList(6 * Index + Config_1300.传感器1低停机延时).IndataValue
             ComboBox5.SelectedIndex = Define_HED200.BigConfig_1300.ConfigList(Index + Config_1300.可编程传感器1报警范围).IndataValue
-            TextBox1.Text = Choose(Index + 1, Define_HED200.Config_string.传感器1字符串, Define_HED200.Config_string.传感器2字符串, Define_HED200.Config_string.传感器3字符串)
+            TextBox1.Text = Choose(Index + 1, Define_HED200.Config_string.传感器1字符串, Define_HED200.Config_string.传感器2字符串, Define_HED200.Config_string.传感器3字符串, Define_HED200.Config_string.传感器4字符串)
         Catch ex As Exception
             MsgBox(ex.Message & vbCr & "Error:" & Me.Name & ".ReadValue", MsgBoxStyle.Critical)
         End Try
@@ -125,14 +127,16 @@ Public Class Frm_Sensor_6_10
             Define_HED200.Config_string.传感器1字符串 = TextBox1.Text
         ElseIf Index = 1 Then
             Define_HED200.Config_string.传感器2字符串 = TextBox1.Text
-        Else
+        ElseIf Index = 2 Then
             Define_HED200.Config_string.传感器3字符串 = TextBox1.Text
+        Else
+            Define_HED200.Config_string.传感器4字符串 = TextBox1.Text
         End If
     End Sub
 
     Private Sub Linguister()
         If Common.Language = Common._Language.简体中文 Or Common.Language = Common._Language.繁體中文 Then
-            GroupBox1.Text = IIf(Index = 2, "冷却液温度传感器", "可编程传感器" & (Index + 1))
+            GroupBox1.Text = Choose(Index + 1, "可编程传感器1", "可编程传感器2", "冷却液温度传感器", "发动机油压传感器")
             Label1.Text = "传感器类型"
             Label2.Text = "曲线类型"
             Label3.Text = "开路动作"
@@ -171,7 +175,7 @@ Public Class Frm_Sensor_6_10
             EditConfig_25.CName = "第7点Y"
             EditConfig_26.CName = "第8点Y"
         Else
-            GroupBox1.Text = IIf(Index = 2, "Coolant Temp Sensor", "Flexible Sensor " & (Index + 1))
+            GroupBox1.Text = Choose(Index + 1, "Flexible Sensor 1", "Flexible Sensor 2", "Coolant Temp Sensor", "Gen Oil Pressure Sensor")
             Label1.Text = "Sensor Type"
             Label2.Text = "Curve Type"
             Label3.Text = "Open Circuit Action"
@@ -214,13 +218,13 @@ Public Class Frm_Sensor_6_10
 
     ''' <summary>
     ''' The curve and unit lists follow the sensor type: pressure, level (also fuel level), or
-    ''' temperature for the rest and for the coolant sensor. A kept index that the new list has not
-    ''' got becomes 0.
+    ''' temperature for the rest. The coolant sensor keeps the temperature lists and the oil pressure
+    ''' sensor the pressure lists. A kept index that the new list has not got becomes 0.
     ''' </summary>
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         Dim Curve As Integer = ComboBox2.SelectedIndex
         Dim Unit As Integer = ComboBox4.SelectedIndex
-        Select Case IIf(Index = 2, 0, ComboBox1.SelectedIndex)
+        Select Case Choose(Index + 1, ComboBox1.SelectedIndex, ComboBox1.SelectedIndex, 0, 2)
             Case 2
                 Common_HED200.AddComboItem(ComboBox2, ParaSet_HED200.PressureCureTypeRIU_C, ParaSet_HED200.PressureCureTypeRIU_TW, ParaSet_HED200.PressureCureTypeRIU_E)
                 Common_HED200.AddComboItem(ComboBox4, ParaSet_HED200.PressureUnit_C, ParaSet_HED200.PressureUnit_TW, ParaSet_HED200.PressureUnit_E)

@@ -190,7 +190,8 @@ Public Class HED200
             Case "BlackBox"
                 fr = Frm_DataAnalysis
             Case "Adjust", "TimeAdjust"
-                fr = New Frm_Calibrate_DateTime
+                ' Its run time is whole hours in two monitor words, low word first.
+                fr = New Frm_Calibrate_DateTime With {.RunTimeEntry = JianKong.发动机运行小时L, .RunTimeAddr = JianKongAddr + JianKong.发动机运行小时L, .HoursLowHigh = True}
             Case "DataAdjust"
                 fr = Frm_Calibrate_VoltCurrent
         End Select

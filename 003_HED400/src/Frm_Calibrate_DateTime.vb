@@ -6,6 +6,15 @@ Imports NorleNix.Common
 ''' </summary>
 Public Class Frm_Calibrate_DateTime
 
+    ''' <summary>
+    ''' Where the run time is: its first monitor entry and that entry's register. HED400 keeps
+    ''' hours, minutes and seconds from entry 72; a module that keeps whole hours in a low and a
+    ''' high word sets HoursLowHigh and its own entry and register when it opens the page.
+    ''' </summary>
+    Public RunTimeEntry As Integer = 72
+    Public RunTimeAddr As UInt32 = 72 + Mod_Enum_HED300.JianKongAddr
+    Public HoursLowHigh As Boolean
+
     Private Sub Frm_Calibrate_DateTime_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         ' Stop the refresh before monitor reading is switched off, so no tick runs without live
         ' data.
@@ -45,9 +54,10 @@ Public Class Frm_Calibrate_DateTime
         Else
             ' Hours are unpadded and minutes and seconds have two digits, e.g. 1234, 5, 7 gives
             ' "1234:05:07".
-            Dim byName As String = Format(Define_HED300.RealTimeData(72), "#0")
-            byName = byName & ":" & Format(Define_HED300.RealTimeData(73), "00")
-            byName = byName & ":" & Format(Define_HED300.RealTimeData(74), "00")
+            Dim byName As String = Format(Define_HED300.RealTimeData(RunTimeEntry), "#0")
+            byName = byName & ":" & Format(Define_HED300.RealTimeData(RunTimeEntry + 1), "00")
+            byName = byName & ":" & Format(Define_HED300.RealTimeData(RunTimeEntry + 2), "00")
+            If HoursLowHigh Then byName = Format(Define_HED300.RealTimeData(RunTimeEntry + 1) * 65536L + Define_HED300.RealTimeData(RunTimeEntry), "#0")
             LblV_21.Text = byName
 
             Label21.Text = ParaSet_HED300.Bit_C(Define_HED300.BigConfig_1000.ConfigList(6).ModValue)
@@ -104,9 +114,12 @@ Public Class Frm_Calibrate_DateTime
         Define_HED300.JZDataBuf(1) = NumericUpDown6.Value Mod 60
         ' Seconds are always reset to zero.
         Define_HED300.JZDataBuf(2) = 0
-        ' The request is set only after the buffer is filled. Offset 72 matches where the tick
-        ' reads the running time.
-        ComCmd.WriteJZData = (72 + Mod_Enum_HED300.JianKongAddr)
+        ' Whole hours are written as their low and high word alone; the control keeps them below
+        ' 65536.
+        If HoursLowHigh Then Define_HED300.JZDataBuf = New Long() {Define_HED300.JZDataBuf(0), 0}
+        ' The request is set only after the buffer is filled, to the register of the entry the
+        ' tick reads the running time from.
+        ComCmd.WriteJZData = RunTimeAddr
     End Sub
 
     Private Sub Linguister()

@@ -137,7 +137,7 @@ Namespace SmartGen
 
     Public Class SharedFun
         Public Shared Function BitUshortN(ByVal D As UShort, ByVal N As Byte) As Boolean
-            Return ((D >> N) And 1) = 1
+            Return Common.BitByteN(D, N)
         End Function
     End Class
 

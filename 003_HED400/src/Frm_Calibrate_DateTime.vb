@@ -52,12 +52,16 @@ Public Class Frm_Calibrate_DateTime
             Button16.Enabled = False
             Button15.Enabled = False
         Else
-            ' Hours are unpadded and minutes and seconds have two digits, e.g. 1234, 5, 7 gives
-            ' "1234:05:07".
-            Dim byName As String = Format(Define_HED300.RealTimeData(RunTimeEntry), "#0")
-            byName = byName & ":" & Format(Define_HED300.RealTimeData(RunTimeEntry + 1), "00")
-            byName = byName & ":" & Format(Define_HED300.RealTimeData(RunTimeEntry + 2), "00")
-            If HoursLowHigh Then byName = Format(Define_HED300.RealTimeData(RunTimeEntry + 1) * 65536L + Define_HED300.RealTimeData(RunTimeEntry), "#0")
+            Dim byName As String
+            If HoursLowHigh Then
+                byName = Format(Define_HED300.RealTimeData(RunTimeEntry + 1) * 65536L + Define_HED300.RealTimeData(RunTimeEntry), "#0")
+            Else
+                ' Hours are unpadded and minutes and seconds have two digits, e.g. 1234, 5, 7 gives
+                ' "1234:05:07".
+                byName = Format(Define_HED300.RealTimeData(RunTimeEntry), "#0")
+                byName = byName & ":" & Format(Define_HED300.RealTimeData(RunTimeEntry + 1), "00")
+                byName = byName & ":" & Format(Define_HED300.RealTimeData(RunTimeEntry + 2), "00")
+            End If
             LblV_21.Text = byName
 
             Label21.Text = ParaSet_HED300.Bit_C(Define_HED300.BigConfig_1000.ConfigList(6).ModValue)

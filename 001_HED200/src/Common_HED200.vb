@@ -210,6 +210,7 @@ Module Common_HED200
                 ReStatus -= 1
                 If ReStatus <= 0 Then Exit Do
             Loop
+            If Not findCheck Then Exit Do
             ' To move to the next chunk, readaddr and DataLeng advance by one chunk and ByteNum is
             ' cleared so the reply length is recomputed.
             If DataLeng > MaxByte And FunNum <> 1 And FunNum <> 5 And FunNum <> 6 Then
@@ -1122,6 +1123,8 @@ L1:
             Com.DropDownWidth = OldW
         Catch ex As Exception
             Com.DropDownWidth = OldW
+        Finally
+            g.Dispose()
         End Try
     End Sub
 

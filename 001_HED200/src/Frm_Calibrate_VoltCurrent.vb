@@ -591,6 +591,7 @@ Public Class Frm_Calibrate_VoltCurrent
             ComCmd.WriteJZData = 0 + CompanyJZAddr
         Catch ex As Exception
             ComCmd.WriteJZData = 0
+            MsgBox(Info(info_Text.误差太大_不能写入), MsgBoxStyle.Information, Info(info_Text.提示))
             Exit Sub
         End Try
     End Sub

@@ -112,6 +112,18 @@ Namespace SmartGen
             Return ((D >> N) And 1) = 1
         End Function
 
+        ''' <summary>
+        ''' Sets a page's list to its stored index. An index outside the list is reported, and the
+        ''' page's other controls still load.
+        ''' </summary>
+        Public Shared Sub SetComboIndex(ByVal Combo As ComboBox, ByVal Index As Integer)
+            Try
+                Combo.SelectedIndex = Index
+            Catch ex As Exception
+                MsgBox(ex.Message & vbCr & "Error:" & Combo.FindForm().Name & ".ReadValue", MsgBoxStyle.Critical)
+            End Try
+        End Sub
+
         Public Shared Sub debugPrint(ByVal msg As String, Optional ByVal exceptionFlag As Boolean = False)
             Debug.Print(msg)
         End Sub

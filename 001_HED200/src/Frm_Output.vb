@@ -50,18 +50,18 @@ Public Class Frm_Output
         Dim i As Byte
         Dim ushortTemp As UShort
 
-        ' A stored index outside a list's range throws at that line. Every later control in this
-        ' block then keeps its previous value.
+        ' A stored index outside a list's range is reported for that list alone; the other
+        ' controls in this block still load.
         Try
             '自定义时间段配置内容
-            ComboBox1.SelectedIndex = BigConfig_2000.ConfigList(0).IndataValue  '开关量输入口1索引
+            SetComboIndex(ComboBox1, BigConfig_2000.ConfigList(0).IndataValue)  '开关量输入口1索引
             ' The table slots are fixed: 0, 1 and 6 for the outputs, 5 for the condition, 3 and 4
             ' for the times, and 2 for the mask. Slots 7 to 12 hold the combined pairs. WriteValue
             ' must use the same slots.
-            ComboBox2.SelectedIndex = BigConfig_2000.ConfigList(1).IndataValue  '开关量输入口2索引
-            ComboBox3.SelectedIndex = BigConfig_2000.ConfigList(6).IndataValue  '开关量输入口3索引
+            SetComboIndex(ComboBox2, BigConfig_2000.ConfigList(1).IndataValue)  '开关量输入口2索引
+            SetComboIndex(ComboBox3, BigConfig_2000.ConfigList(6).IndataValue)  '开关量输入口3索引
 
-            ComboBox4.SelectedIndex = BigConfig_2000.ConfigList(5).IndataValue  '配置条件索引
+            SetComboIndex(ComboBox4, BigConfig_2000.ConfigList(5).IndataValue)  '配置条件索引
             ' The delay and duration editors accept 0 to 7200 s.
             EditConfig_1.CValue = BigConfig_2000.ConfigList(3).IndataValue   '延时输出时间
             EditConfig_2.CValue = BigConfig_2000.ConfigList(4).IndataValue  '输出时间
@@ -75,13 +75,13 @@ Public Class Frm_Output
             Next
 
             '自定义组合输出配置
-            cboOutput1.SelectedIndex = BigConfig_2000.ConfigList(8).IndataValue        ' 输出口1索引
-            cboOutput2.SelectedIndex = BigConfig_2000.ConfigList(10).IndataValue        ' 输出口2索引
-            cboOutput3.SelectedIndex = BigConfig_2000.ConfigList(12).IndataValue        ' 输出口3索引
+            SetComboIndex(cboOutput1, BigConfig_2000.ConfigList(8).IndataValue)        ' 输出口1索引
+            SetComboIndex(cboOutput2, BigConfig_2000.ConfigList(10).IndataValue)        ' 输出口2索引
+            SetComboIndex(cboOutput3, BigConfig_2000.ConfigList(12).IndataValue)        ' 输出口3索引
 
-            cboAV1.SelectedIndex = BigConfig_2000.ConfigList(7).IndataValue        '有效时间1索引
-            cboAV2.SelectedIndex = BigConfig_2000.ConfigList(9).IndataValue        ' 有效时间2索引
-            cboAV3.SelectedIndex = BigConfig_2000.ConfigList(11).IndataValue        '有效时间3索引
+            SetComboIndex(cboAV1, BigConfig_2000.ConfigList(7).IndataValue)        '有效时间1索引
+            SetComboIndex(cboAV2, BigConfig_2000.ConfigList(9).IndataValue)        ' 有效时间2索引
+            SetComboIndex(cboAV3, BigConfig_2000.ConfigList(11).IndataValue)        '有效时间3索引
         Catch ex As Exception
             MsgBox(ex.Message & vbCr & "Error:" & Me.Name & ".ReadValue", MsgBoxStyle.Critical)
         End Try

@@ -394,7 +394,7 @@ Partial Public Class Frm_UserPage_HGM6100N
                     End If
                 End If
             Next
-            FLP.Controls.Clear()
+            ClearAndDispose(FLP.Controls)
             FLP.SuspendLayout()
             FLP.Controls.AddRange(tempPageList.ToArray())
             ' Pages are added in tempPageList order, and DataToArray later saves them in this same
@@ -462,12 +462,15 @@ Partial Public Class Frm_UserPage_HGM6100N
             isTitleRow = False
             For Each tempPage In FLP.Controls
                 If tempPage.PageType = Enum_PageType.FullPage_Alarm Then
-                    ' 65280 is 255 * 256 and 65024 is 254 * 256. Only the high byte is set, and
-                    ' the next four words stay zero from the Array.Clear above.
-                    UserPageData(DataIndex) = 65280
+                    ' 65280 is 255 * 256 and 65024 is 254 * 256. Word 0 keeps the layout code and
+                    ' only the high byte of word 1 is set. The other words stay zero from the
+                    ' Array.Clear above.
+                    UserPageData(DataIndex) = PageLayoutCode(tempPage)
+                    UserPageData(DataIndex + 1) = 65280
                     DataIndex += 5
                 ElseIf tempPage.PageType = Enum_PageType.FullPage_UserPage Then
-                    UserPageData(DataIndex) = 65024
+                    UserPageData(DataIndex) = PageLayoutCode(tempPage)
+                    UserPageData(DataIndex + 1) = 65024
                     DataIndex += 5
                 ElseIf tempPage.PageType = Enum_PageType.NormalPage Then
                     ' Test TableLayoutPanel4 before TableLayoutPanel1, because a layout 6 page
@@ -665,6 +668,16 @@ Partial Public Class Frm_UserPage_HGM6100N
         End If
     End Sub
 
+    ''' <summary>
+    ''' Layout code of a page from its visible panels, tested in the same order as DataToArray.
+    ''' </summary>
+    Private Function PageLayoutCode(ByVal tempPage As DefinePage_HGM6100N) As UShort
+        If tempPage.TableLayoutPanel4.Visible Then Return 6
+        If tempPage.TableLayoutPanel1.Visible Then Return 4
+        If tempPage.TableLayoutPanel3.Visible Then Return 2
+        Return 1
+    End Function
+
     ' 隐藏
     Private Sub FlowLayoutPanel1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles FlowLayoutPanel1.MouseEnter
         If CurrentPage Is Nothing = False Then CurrentPage.SetButtonVisible(False)
@@ -761,6 +774,17 @@ Partial Public Class Frm_UserPage_HGM6100N
             AddNode(TreeView1.Nodes, 0, Enum_NodeType.HalfRow_Str, "10", "      100h        10 累计运行")
             AddNode(TreeView1.Nodes, 0, Enum_NodeType.HalfRow_Str, "11", "    10km/h        11 车速")
         ElseIf Language = _Language.繁體中文 Then
+            AddNode(TreeView1.Nodes, 0, Enum_NodeType.HalfRow_Str, "1", "      1500rpm     1 發動機轉速")
+            AddNode(TreeView1.Nodes, 0, Enum_NodeType.HalfRow_Str, "2", "      60℃        2 冷卻液溫度(輸入口3)")
+            AddNode(TreeView1.Nodes, 0, Enum_NodeType.HalfRow_Str, "3", "      1000kPa     3 機油壓力(輸入口4)")
+            AddNode(TreeView1.Nodes, 0, Enum_NodeType.HalfRow_Str, "4", "      24.5V       4 電池電壓")
+            AddNode(TreeView1.Nodes, 0, Enum_NodeType.HalfRow_Str, "5", "      24.5V       5 充電機電壓")
+            AddNode(TreeView1.Nodes, 0, Enum_NodeType.HalfRow_Str, "6", "      輸出        6 輸出口狀態")
+            AddNode(TreeView1.Nodes, 0, Enum_NodeType.HalfRow_Str, "7", "      60℃        7 傳感器(輸入口)1")
+            AddNode(TreeView1.Nodes, 0, Enum_NodeType.HalfRow_Str, "8", "      60℃        8 傳感器(輸入口)2")
+            AddNode(TreeView1.Nodes, 0, Enum_NodeType.HalfRow_Str, "9", "                  9 保留")
+            AddNode(TreeView1.Nodes, 0, Enum_NodeType.HalfRow_Str, "10", "      100h        10 累計運行")
+            AddNode(TreeView1.Nodes, 0, Enum_NodeType.HalfRow_Str, "11", "    10km/h        11 車速")
         Else
             AddNode(TreeView1.Nodes, 0, Enum_NodeType.HalfRow_Str, "1", "      1500rpm     1 Engine Speed")
             AddNode(TreeView1.Nodes, 0, Enum_NodeType.HalfRow_Str, "2", "      60℃        2 Coolant Temp(Input3)")
@@ -838,6 +862,8 @@ Partial Public Class Frm_UserPage_HGM6100N
                     ReadValue(Me.FlowLayoutPanel2, 1, True)
                 ElseIf Me.ComboBox1.SelectedIndex = 2 Then
                     ReadValue(Me.FlowLayoutPanel3, 2, True)
+                    ' FlowLayoutPanel2 is rebuilt as well, because WriteValue commits from it.
+                    ReadValue(Me.FlowLayoutPanel2, 1, True)
                 End If
             End If
         Catch ex As Exception

@@ -107,5 +107,14 @@ Module ModSub
 
     End Sub
 
+    ''' <summary>Removes every control of the collection and disposes it.</summary>
+    Public Sub ClearAndDispose(ByVal Controls As Control.ControlCollection)
+        Dim removed(Controls.Count - 1) As Control
+        Controls.CopyTo(removed, 0)
+        Controls.Clear()
+        For Each c As Control In removed
+            c.Dispose()
+        Next
+    End Sub
 
 End Module

@@ -195,7 +195,7 @@ Public Class HED200
             Case "DataAdjust"
                 fr = Frm_Calibrate_VoltCurrent
         End Select
-        If fr Is Nothing Then
+        If fr Is Nothing OrElse fr.IsDisposed Then
             Exit Sub
         End If
         fr.Text = e.Node.Text

@@ -476,7 +476,9 @@ Partial Public Class Frm_GensState
             ' This is a 32-bit value from word 2 (high) and word 1 (low). From version value 31 on
             ' it is in tenths. Example: 12345 shows as "1234.5", but below 31 it shows as "12345".
             Dim SysRate As Integer = RealTimeData(2) * 65536 + RealTimeData(1)
-            If SysRate = 2147483646 Then
+            If SysRate = 2147483647 Then
+                LblV_51.Text = "++++"
+            ElseIf SysRate = 2147483646 Then
                 LblV_51.Text = "####"
             ElseIf RealTimeData(51) < 31 Then
                 LblV_51.Text = SysRate

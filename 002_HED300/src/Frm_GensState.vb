@@ -82,7 +82,7 @@ Partial Public Class Frm_GensState
     "Sensor 2 Open", "Sensor 2 High", "Sensor 2 Low", "Sensor 2 Error", _
     "Maint.1 Warn", "Maint.2 Warn", "Maint.3 Warn", "Maint.4 Warn", "Maint.5 Warn", _
     "Bat. Undervoltage", "Bat. Overvoltage", "Over Speed Warn", "Under Speed Warn", _
-    "维护1停机", "维护2停机", "维护3停机", "维护4停机", "维护5停机", _
+    "Maint.1 Stop", "Maint.2 Stop", "Maint.3 Stop", "Maint.4 Stop", "Maint.5 Stop", _
     "ECU Warn", "ECU Stop", "Regen Warn", _
     "EGR Fault", "DPF Fault", "DPF Regen", "DPF Inhibit", "DPF Lamp", "DPF ACK", _
     "DEF level Low", "Over Coolant Temp", "Under Coolant Temp", _

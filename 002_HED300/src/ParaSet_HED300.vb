@@ -563,8 +563,7 @@ Module ParaSet_HED300
 
     Public Input_1_TW() As String = {"00 用户自定义", "01 DPF手動再生", "02 DPF禁止再生", "03 調速使能", "04 升速輸入", _
                                      "05 降速輸入", "06 禁止本地CAN调速", "07 1档转速输入", "08 2档转速输入", "09 怠速/额速", _
-                                     "10 紧急停机输入", "11 保留", "07 保留", "08 保留", "09 保留", "10 保留", _
-                                     "11 保留", "12 保留", "13 保留", "14 保留", "15 保留"}
+                                     "10 紧急停机输入", "11 保留", "12 保留", "13 保留", "14 保留", "15 保留"}
     Public Input_1_E() As String = {"00 User Configured", "01 DPF Manual Regen", "02 DPF Inhibit Regen", "03 Adjust Speed Enable", "04 Raise Speed", _
                                     "05 Drop Speed", "06 CANAdjspeedInhibit", "07 Gear 1 Active", "08 Gear 2 Active", "09 Idle/Rate Speed", "10 Emergency Stop Input", "11 Reserved", "12 Reserved", "13 Reserved", "14 Reserved", "15 Reserved"}
 

@@ -72,14 +72,14 @@ Public Class DefinePage_HGM6100N
                         End If
                     End If
                     Me.PicNewPage.Visible = False
-                ' Every assignment of NewPage or a full-page type removes all rows from the three
-                ' panels, even when the type does not change.
+                ' Every assignment of NewPage or a full-page type removes and disposes all rows of the
+                ' three panels, even when the type does not change.
                 Case Enum_PageType.NewPage
-                    Me.TableLayoutPanel1.Controls.Clear()
+                    ClearAndDispose(Me.TableLayoutPanel1.Controls)
                     Me.TableLayoutPanel1.Enabled = False
-                    Me.TableLayoutPanel2.Controls.Clear()
+                    ClearAndDispose(Me.TableLayoutPanel2.Controls)
                     Me.TableLayoutPanel2.Enabled = False
-                    Me.TableLayoutPanel3.Controls.Clear()
+                    ClearAndDispose(Me.TableLayoutPanel3.Controls)
                     Me.TableLayoutPanel3.Enabled = False
                     Me.PicNewPage.Visible = True
                     If Common.Language = 0 Then
@@ -90,19 +90,19 @@ Public Class DefinePage_HGM6100N
                         Me.Label7.Text = "Normal Running"
                     End If
                 Case Enum_PageType.FullPage_UserPage
-                    Me.TableLayoutPanel1.Controls.Clear()
+                    ClearAndDispose(Me.TableLayoutPanel1.Controls)
                     Me.TableLayoutPanel1.Enabled = False
-                    Me.TableLayoutPanel2.Controls.Clear()
+                    ClearAndDispose(Me.TableLayoutPanel2.Controls)
                     Me.TableLayoutPanel2.Enabled = False
-                    Me.TableLayoutPanel3.Controls.Clear()
+                    ClearAndDispose(Me.TableLayoutPanel3.Controls)
                     Me.TableLayoutPanel3.Enabled = False
                     Me.PicNewPage.Visible = False
                 Case Enum_PageType.FullPage_Alarm
-                    Me.TableLayoutPanel1.Controls.Clear()
+                    ClearAndDispose(Me.TableLayoutPanel1.Controls)
                     Me.TableLayoutPanel1.Enabled = False
-                    Me.TableLayoutPanel2.Controls.Clear()
+                    ClearAndDispose(Me.TableLayoutPanel2.Controls)
                     Me.TableLayoutPanel2.Enabled = False
-                    Me.TableLayoutPanel3.Controls.Clear()
+                    ClearAndDispose(Me.TableLayoutPanel3.Controls)
                     Me.TableLayoutPanel3.Enabled = False
                     Me.PicNewPage.Visible = False
             End Select
@@ -504,6 +504,7 @@ Public Class DefinePage_HGM6100N
         ' Set only after a confirmed removal; a refused or cancelled delete leaves it unchanged.
         Common.DeleteOne = True
         SetPageID(obj)
+        obj.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))
 
     End Sub
     Private Sub TableLayoutPanel1_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles TableLayoutPanel1.DragEnter

@@ -30,21 +30,27 @@ Public Class DefinePage_HGM6100N_1
                     End If
                     Me.PicNewPage.Visible = False
                 Case Enum_PageType.NewPage '只有标头
-                    ' Clear detaches the row controls from the table.
-                    Me.TableLayoutPanel1.Controls.Clear()
+                    ' The row controls are detached from the table and disposed.
+                    ClearAndDispose(Me.TableLayoutPanel1.Controls)
                     Me.TableLayoutPanel1.Enabled = False
                     Me.PicNewPage.Visible = True
                 Case Enum_PageType.FullPage_Alarm '标头把容器填满
-                    Me.TableLayoutPanel1.Controls.Clear()
+                    ClearAndDispose(Me.TableLayoutPanel1.Controls)
                     Me.TableLayoutPanel1.Enabled = False
                     Me.PicNewPage.Visible = False
                 Case Enum_PageType.FullPage_UserPage '标头把容器填满
-                    Me.TableLayoutPanel1.Controls.Clear()
+                    ClearAndDispose(Me.TableLayoutPanel1.Controls)
                     Me.TableLayoutPanel1.Enabled = False
                     Me.PicNewPage.Visible = False
             End Select
         End Set
     End Property
+    Private Shared Function IsNewPage(ByVal page As Control) As Boolean
+        If TypeOf page Is DefinePage_HGM6100N Then
+            Return CType(page, DefinePage_HGM6100N).PageType = Enum_PageType.NewPage
+        End If
+        Return CType(page, DefinePage_HGM6100N_1).PageType = Enum_PageType.NewPage
+    End Function
     ''' <summary>
     ''' 无参构造函数
     ''' </summary>
@@ -342,7 +348,7 @@ Public Class DefinePage_HGM6100N_1
         ' appended unless the new last page already is one. Example: PageCount 8 leaves 7 pages,
         ' and the last is Item(6).
         If parent.Controls.Count = UserPageDefine_HGM6100N.PageCount - 1 Then
-            If CType(parent.Controls.Item(UserPageDefine_HGM6100N.PageCount - 2), DefinePage_HGM6100N_1).PageType <> Enum_PageType.NewPage Then
+            If Not IsNewPage(parent.Controls.Item(UserPageDefine_HGM6100N.PageCount - 2)) Then
                 Dim P As New DefinePage_HGM6100N_1
                 P.PageType = Enum_PageType.NewPage
                 parent.Controls.Add(P)
@@ -350,6 +356,7 @@ Public Class DefinePage_HGM6100N_1
 
         End If
         Call SetPageID(parent)
+        parent.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))
         Exit Sub
     End Sub
 
@@ -485,10 +492,10 @@ Public Class DefinePage_HGM6100N_1
     Private Sub PicLeftNew_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PicLeftNew.Click
         Dim parent As System.Windows.Forms.FlowLayoutPanel = Me.Parent
         ' At capacity, a page can be added only by dropping the trailing placeholder. If the last
-        ' page is a real page, nothing is added. The cast assumes the last control is this class.
+        ' page is a real page, nothing is added. The last control may be either page class.
         If parent.Controls.Count >= UserPageDefine_HGM6100N.PageCount Then
-            Dim lastpage As DefinePage_HGM6100N_1 = CType(parent.Controls.Item(parent.Controls.Count - 1), DefinePage_HGM6100N_1)
-            If lastpage.PageType = Enum_PageType.NewPage Then
+            Dim lastpage As Control = parent.Controls.Item(parent.Controls.Count - 1)
+            If IsNewPage(lastpage) Then
                 parent.Controls.Remove(lastpage)
             Else
                 Exit Sub
@@ -509,8 +516,8 @@ Public Class DefinePage_HGM6100N_1
         ' If every slot is now a real page, no more can be added, so this page hides its add
         ' buttons.
         If parent.Controls.Count >= UserPageDefine_HGM6100N.PageCount Then
-            Dim lastpage As DefinePage_HGM6100N_1 = CType(parent.Controls.Item(parent.Controls.Count - 1), DefinePage_HGM6100N_1)
-            If lastpage.PageType = Enum_PageType.NewPage Then
+            Dim lastpage As Control = parent.Controls.Item(parent.Controls.Count - 1)
+            If IsNewPage(lastpage) Then
 
             Else
                 PicLeftNew.Visible = False
@@ -526,8 +533,8 @@ Public Class DefinePage_HGM6100N_1
     Private Sub PicRightNew_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PicRightNew.Click
         Dim parent As System.Windows.Forms.FlowLayoutPanel = Me.Parent
         If parent.Controls.Count >= UserPageDefine_HGM6100N.PageCount Then
-            Dim lastpage As DefinePage_HGM6100N_1 = CType(parent.Controls.Item(parent.Controls.Count - 1), DefinePage_HGM6100N_1)
-            If lastpage.PageType = Enum_PageType.NewPage Then
+            Dim lastpage As Control = parent.Controls.Item(parent.Controls.Count - 1)
+            If IsNewPage(lastpage) Then
                 parent.Controls.Remove(lastpage)
             Else
                 Exit Sub
@@ -545,8 +552,8 @@ Public Class DefinePage_HGM6100N_1
         parent.Controls.SetChildIndex(newpage, index)
         Call SetPageID(parent)
         If parent.Controls.Count >= UserPageDefine_HGM6100N.PageCount Then
-            Dim lastpage As DefinePage_HGM6100N_1 = CType(parent.Controls.Item(parent.Controls.Count - 1), DefinePage_HGM6100N_1)
-            If lastpage.PageType = Enum_PageType.NewPage Then
+            Dim lastpage As Control = parent.Controls.Item(parent.Controls.Count - 1)
+            If IsNewPage(lastpage) Then
 
             Else
                 PicLeftNew.Visible = False

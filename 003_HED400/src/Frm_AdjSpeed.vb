@@ -64,10 +64,10 @@ Public Class Frm_AdjSpeed
             ComboBox2.SelectedIndex = BigConfig_1200.ConfigList(3).IndataValue
             EditConfig_10.CValue = BigConfig_1200.ConfigList(5).IndataValue
             EditConfig_11.CValue = BigConfig_1200.ConfigList(6).IndataValue
-            ' ComboBox6 is set before ComboBox5, so ComboBox5's handler rebuilds ComboBox6 and
-            ' keeps this index only if it is still in range. Otherwise ComboBox6 falls back to 0.
-            ComboBox6.SelectedIndex = BigConfig_1200.ConfigList(8).IndataValue
+            ' ComboBox5 is set before ComboBox6, since ComboBox5's handler rebuilds ComboBox6. The
+            ' stored index is kept only if it is in range of the final list. Otherwise ComboBox6 falls back to 0.
             ComboBox5.SelectedIndex = BigConfig_1200.ConfigList(9).IndataValue
+            ComboBox6.SelectedIndex = IIf(BigConfig_1200.ConfigList(8).IndataValue < ComboBox6.Items.Count, BigConfig_1200.ConfigList(8).IndataValue, 0)
             CheckBox5.Checked = IIf(BigConfig_1200.ConfigList(7).IndataValue = 1, True, False)
             EditConfig_13.CValue = BigConfig_1200.ConfigList(10).IndataValue
             EditConfig_12.CValue = BigConfig_1200.ConfigList(11).IndataValue

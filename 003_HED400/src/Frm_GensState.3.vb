@@ -783,10 +783,12 @@ Partial Public Class Frm_GensState
 
                 ' The running hours are register 53 as the high word times 65536 plus register 52
                 ' as the low word, in tenths of an hour. For example, high 0 and low 12345 show
-                ' "1234.5h". The value &H7FFFFFFE shows as "####". Every other value, &H7FFFFFFF
-                ' included, goes through the scaling.
+                ' "1234.5h". The value &H7FFFFFFF shows as "++++" and &H7FFFFFFE shows as "####".
+                ' Every other value goes through the scaling.
                 Dim tmp As Integer = RealTimeData(53) * 65536 + RealTimeData(52)
-                If tmp = &H7FFFFFFE Then
+                If tmp = &H7FFFFFFF Then
+                    LblV_1524.Text = "++++"
+                ElseIf tmp = &H7FFFFFFE Then
                     LblV_1524.Text = "####"
                 Else
                     Dim temp = CDbl(tmp) * 0.1

@@ -371,7 +371,7 @@ Module ParaSet_HED300
     ''' </summary>
     Public Interface_Sensor_C() As String = {"0 电阻", "1 电流", "2 电压"}
     Public Interface_Sensor_TW() As String = {"0 电阻", "1 电流", "2 电压"}
-    Public Interface_Sensor_E() As String = {"0 Resistance", "1 Voltage", "2 Current"}
+    Public Interface_Sensor_E() As String = {"0 Resistance", "1 Current", "2 Voltage"}
     ''' <summary>
     ''' Holds only entry 0 of Interface_Sensor_*, so the only valid index is 0.
     ''' </summary>
@@ -529,7 +529,7 @@ Module ParaSet_HED300
 
     Public Main_UI_E() As String = {"Engine Speed", "Engine Water Temp", "Engine Oil Pres", "Fuel Level", "Bat.Volt", _
         "Charge Volt", "Total Run Time", "Aux Sensor 1", "Aux Sensor 2", "Aux Sensor 3", "Aux Sensor 4", _
-        "Aux Sensor 5", "Aux Sensor 6", "Load Ratio", "Torque Precent", "DEF Level", "DPF Carbon Load", "DPF SootLoad", "Vehicle Speed", "Fric. Torque", "Flow", "Roll Speed"}
+        "Aux Sensor 5", "Aux Sensor 6", "Load Ratio", "Torque Precent", "DEF Level", "DPF Carbon Load", "DPF SootLoad", "Vehicle Speed", "Fric. Torque", "Atmos.Pres", "Roll Speed"}
 
 #Region "传感器类型"
     Public SensorType_C() As String = {"未使用", "温度传感器", "压力传感器", "液位传感器", "流量传感器", "位移传感器", "角度传感器"}

@@ -256,6 +256,7 @@ Module Common_HED300
 
                 Exit Do
             Loop
+            If Result = False Then Exit Do
 
             ' Functions 1, 5 and 6 always finish in one request. Example at 9600 baud with
             ' function 3 and DataLeng = 300: chunks of 120, 120 and 60 registers at StartAddr,
@@ -2164,6 +2165,8 @@ ErrH:       '通信出错
             Com.DropDownWidth = int_maxWidth
         Catch ex As Exception
             Com.DropDownWidth = int_maxWidth
+        Finally
+            grpaghics.Dispose()
         End Try
     End Sub
 

@@ -219,6 +219,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
             ComCmd.WriteJZData = 0 + CompanyJZAddr
         Catch ex As Exception
             ComCmd.WriteJZData = 0
+            MsgBox(Common_HED300.Info(info_Text.误差太大_不能写入, 0), MsgBoxStyle.Information, Common_HED300.Info(info_Text.提示, 0))
         End Try
     End Sub
 

@@ -41,28 +41,28 @@ Public Class Frm_Input
 
     Private Sub ReadValue()
         Try
-            ComboBox1.SelectedIndex = Define_HED200.BigConfig_1900.ConfigList(Config_1900.输入口1设置).IndataValue
-            ComboBox2.SelectedIndex = Define_HED200.BigConfig_1900.ConfigList(Config_1900.输入口1有效类型).IndataValue
-            ComboBox3.SelectedIndex = Define_HED200.BigConfig_1900.ConfigList(Config_1900.输入口1有效范围).IndataValue
-            ComboBox4.SelectedIndex = Define_HED200.BigConfig_1900.ConfigList(Config_1900.输入口1有效动作).IndataValue
+            SetComboIndex(ComboBox1, Define_HED200.BigConfig_1900.ConfigList(Config_1900.输入口1设置).IndataValue)
+            SetComboIndex(ComboBox2, Define_HED200.BigConfig_1900.ConfigList(Config_1900.输入口1有效类型).IndataValue)
+            SetComboIndex(ComboBox3, Define_HED200.BigConfig_1900.ConfigList(Config_1900.输入口1有效范围).IndataValue)
+            SetComboIndex(ComboBox4, Define_HED200.BigConfig_1900.ConfigList(Config_1900.输入口1有效动作).IndataValue)
             EditConfig_1.CValue = Define_HED200.BigConfig_1900.ConfigList(Config_1900.输入口1输入延时).IndataValue
             TextBox1.Text = Define_HED200.Config_string.输入口1字符串
-            ComboBox5.SelectedIndex = Define_HED200.BigConfig_1900.ConfigList(Config_1900.输入口2设置).IndataValue
-            ComboBox6.SelectedIndex = Define_HED200.BigConfig_1900.ConfigList(Config_1900.输入口2有效类型).IndataValue
-            ComboBox7.SelectedIndex = Define_HED200.BigConfig_1900.ConfigList(Config_1900.输入口2有效范围).IndataValue
-            ComboBox8.SelectedIndex = Define_HED200.BigConfig_1900.ConfigList(Config_1900.输入口2有效动作).IndataValue
+            SetComboIndex(ComboBox5, Define_HED200.BigConfig_1900.ConfigList(Config_1900.输入口2设置).IndataValue)
+            SetComboIndex(ComboBox6, Define_HED200.BigConfig_1900.ConfigList(Config_1900.输入口2有效类型).IndataValue)
+            SetComboIndex(ComboBox7, Define_HED200.BigConfig_1900.ConfigList(Config_1900.输入口2有效范围).IndataValue)
+            SetComboIndex(ComboBox8, Define_HED200.BigConfig_1900.ConfigList(Config_1900.输入口2有效动作).IndataValue)
             EditConfig_2.CValue = Define_HED200.BigConfig_1900.ConfigList(Config_1900.输入口2输入延时).IndataValue
             TextBox2.Text = Define_HED200.Config_string.输入口2字符串
-            ComboBox9.SelectedIndex = Define_HED200.BigConfig_1900.ConfigList(Config_1900.输入口3设置).IndataValue
-            ComboBox10.SelectedIndex = Define_HED200.BigConfig_1900.ConfigList(Config_1900.输入口3有效类型).IndataValue
-            ComboBox11.SelectedIndex = Define_HED200.BigConfig_1900.ConfigList(Config_1900.输入口3有效范围).IndataValue
-            ComboBox12.SelectedIndex = Define_HED200.BigConfig_1900.ConfigList(Config_1900.输入口3有效动作).IndataValue
+            SetComboIndex(ComboBox9, Define_HED200.BigConfig_1900.ConfigList(Config_1900.输入口3设置).IndataValue)
+            SetComboIndex(ComboBox10, Define_HED200.BigConfig_1900.ConfigList(Config_1900.输入口3有效类型).IndataValue)
+            SetComboIndex(ComboBox11, Define_HED200.BigConfig_1900.ConfigList(Config_1900.输入口3有效范围).IndataValue)
+            SetComboIndex(ComboBox12, Define_HED200.BigConfig_1900.ConfigList(Config_1900.输入口3有效动作).IndataValue)
             EditConfig_3.CValue = Define_HED200.BigConfig_1900.ConfigList(Config_1900.输入口3输入延时).IndataValue
             TextBox3.Text = Define_HED200.Config_string.输入口3字符串
-            ComboBox13.SelectedIndex = Define_HED200.BigConfig_1900.ConfigList(Config_1900.输入口4设置).IndataValue
-            ComboBox14.SelectedIndex = Define_HED200.BigConfig_1900.ConfigList(Config_1900.输入口4有效类型).IndataValue
-            ComboBox15.SelectedIndex = Define_HED200.BigConfig_1900.ConfigList(Config_1900.输入口4有效范围).IndataValue
-            ComboBox16.SelectedIndex = Define_HED200.BigConfig_1900.ConfigList(Config_1900.输入口4有效动作).IndataValue
+            SetComboIndex(ComboBox13, Define_HED200.BigConfig_1900.ConfigList(Config_1900.输入口4设置).IndataValue)
+            SetComboIndex(ComboBox14, Define_HED200.BigConfig_1900.ConfigList(Config_1900.输入口4有效类型).IndataValue)
+            SetComboIndex(ComboBox15, Define_HED200.BigConfig_1900.ConfigList(Config_1900.输入口4有效范围).IndataValue)
+            SetComboIndex(ComboBox16, Define_HED200.BigConfig_1900.ConfigList(Config_1900.输入口4有效动作).IndataValue)
             EditConfig_4.CValue = Define_HED200.BigConfig_1900.ConfigList(Config_1900.输入口4输入延时).IndataValue
             TextBox4.Text = Define_HED200.Config_string.输入口4字符串
         Catch ex As Exception

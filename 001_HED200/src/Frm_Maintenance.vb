@@ -47,52 +47,52 @@ Public Class Frm_Maintenance
         Try
             CheckBox1.Checked = IIf(Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护1使能).IndataValue = 1, True, False)
             EditConfig_1.CValue = Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护1维护时间).IndataValue
-            ComboBox1.SelectedIndex = Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护1时间到动作类型).IndataValue
+            SetComboIndex(ComboBox1, Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护1时间到动作类型).IndataValue)
             EditConfig_2.CValue = Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护1预警A时间).IndataValue
-            ComboBox2.SelectedIndex = Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护1预警A动作).IndataValue
+            SetComboIndex(ComboBox2, Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护1预警A动作).IndataValue)
             EditConfig_3.CValue = Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护1预警B时间).IndataValue
-            ComboBox3.SelectedIndex = Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护1预警B动作).IndataValue
-            ComboBox4.SelectedIndex = Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护1计时方式).IndataValue
+            SetComboIndex(ComboBox3, Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护1预警B动作).IndataValue)
+            SetComboIndex(ComboBox4, Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护1计时方式).IndataValue)
             CheckBox6.Checked = IIf(Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护1重置维护时间).IndataValue = 1, True, False)
             TextBox1.Text = Define_HED200.Config_string.维护1标签
             CheckBox2.Checked = IIf(Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护2使能).IndataValue = 1, True, False)
             EditConfig_4.CValue = Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护2维护时间).IndataValue
-            ComboBox5.SelectedIndex = Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护2时间到动作类型).IndataValue
+            SetComboIndex(ComboBox5, Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护2时间到动作类型).IndataValue)
             EditConfig_5.CValue = Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护2预警A时间).IndataValue
-            ComboBox6.SelectedIndex = Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护2预警A动作).IndataValue
+            SetComboIndex(ComboBox6, Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护2预警A动作).IndataValue)
             EditConfig_6.CValue = Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护2预警B时间).IndataValue
-            ComboBox7.SelectedIndex = Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护2预警B动作).IndataValue
-            ComboBox8.SelectedIndex = Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护2计时方式).IndataValue
+            SetComboIndex(ComboBox7, Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护2预警B动作).IndataValue)
+            SetComboIndex(ComboBox8, Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护2计时方式).IndataValue)
             CheckBox7.Checked = IIf(Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护2重置维护时间).IndataValue = 1, True, False)
             TextBox2.Text = Define_HED200.Config_string.维护2标签
             CheckBox3.Checked = IIf(Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护3使能).IndataValue = 1, True, False)
             EditConfig_7.CValue = Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护3维护时间).IndataValue
-            ComboBox9.SelectedIndex = Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护3时间到动作类型).IndataValue
+            SetComboIndex(ComboBox9, Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护3时间到动作类型).IndataValue)
             EditConfig_8.CValue = Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护3预警A时间).IndataValue
-            ComboBox10.SelectedIndex = Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护3预警A动作).IndataValue
+            SetComboIndex(ComboBox10, Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护3预警A动作).IndataValue)
             EditConfig_9.CValue = Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护3预警B时间).IndataValue
-            ComboBox11.SelectedIndex = Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护3预警B动作).IndataValue
-            ComboBox12.SelectedIndex = Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护3计时方式).IndataValue
+            SetComboIndex(ComboBox11, Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护3预警B动作).IndataValue)
+            SetComboIndex(ComboBox12, Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护3计时方式).IndataValue)
             CheckBox8.Checked = IIf(Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护3重置维护时间).IndataValue = 1, True, False)
             TextBox3.Text = Define_HED200.Config_string.维护3标签
             CheckBox4.Checked = IIf(Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护4使能).IndataValue = 1, True, False)
             EditConfig_10.CValue = Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护4维护时间).IndataValue
-            ComboBox13.SelectedIndex = Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护4时间到动作类型).IndataValue
+            SetComboIndex(ComboBox13, Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护4时间到动作类型).IndataValue)
             EditConfig_11.CValue = Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护4预警A时间).IndataValue
-            ComboBox14.SelectedIndex = Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护4预警A动作).IndataValue
+            SetComboIndex(ComboBox14, Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护4预警A动作).IndataValue)
             EditConfig_12.CValue = Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护4预警B时间).IndataValue
-            ComboBox15.SelectedIndex = Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护4预警B动作).IndataValue
-            ComboBox16.SelectedIndex = Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护4计时方式).IndataValue
+            SetComboIndex(ComboBox15, Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护4预警B动作).IndataValue)
+            SetComboIndex(ComboBox16, Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护4计时方式).IndataValue)
             CheckBox9.Checked = IIf(Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护4重置维护时间).IndataValue = 1, True, False)
             TextBox4.Text = Define_HED200.Config_string.维护4标签
             CheckBox5.Checked = IIf(Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护5使能).IndataValue = 1, True, False)
             EditConfig_13.CValue = Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护5维护时间).IndataValue
-            ComboBox17.SelectedIndex = Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护5时间到动作类型).IndataValue
+            SetComboIndex(ComboBox17, Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护5时间到动作类型).IndataValue)
             EditConfig_14.CValue = Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护5预警A时间).IndataValue
-            ComboBox18.SelectedIndex = Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护5预警A动作).IndataValue
+            SetComboIndex(ComboBox18, Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护5预警A动作).IndataValue)
             EditConfig_15.CValue = Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护5预警B时间).IndataValue
-            ComboBox19.SelectedIndex = Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护5预警B动作).IndataValue
-            ComboBox20.SelectedIndex = Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护5计时方式).IndataValue
+            SetComboIndex(ComboBox19, Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护5预警B动作).IndataValue)
+            SetComboIndex(ComboBox20, Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护5计时方式).IndataValue)
             CheckBox10.Checked = IIf(Define_HED200.BigConfig_2100.ConfigList(Config_2100.维护5重置维护时间).IndataValue = 1, True, False)
             TextBox5.Text = Define_HED200.Config_string.维护5标签
         Catch ex As Exception

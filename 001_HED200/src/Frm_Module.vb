@@ -33,15 +33,15 @@ Public Class Frm_Module
     Private Sub ReadValue()
         Try
             EditConfig_1.CValue = Define_HED200.BigConfig_1200.ConfigList(Config_1200.通信地址).IndataValue
-            ComboBox1.SelectedIndex = Define_HED200.BigConfig_1200.ConfigList(Config_1200.语言选择).IndataValue
+            SetComboIndex(ComboBox1, Define_HED200.BigConfig_1200.ConfigList(Config_1200.语言选择).IndataValue)
             EditConfig_2.CValue = Define_HED200.BigConfig_1200.ConfigList(Config_1200.进参数配置密码).IndataValue
-            ComboBox2.SelectedIndex = Define_HED200.BigConfig_1200.ConfigList(Config_1200.停止位).IndataValue
-            ComboBox3.SelectedIndex = Define_HED200.BigConfig_1200.ConfigList(Config_1200.RS485波特率设置).IndataValue
+            SetComboIndex(ComboBox2, Define_HED200.BigConfig_1200.ConfigList(Config_1200.停止位).IndataValue)
+            SetComboIndex(ComboBox3, Define_HED200.BigConfig_1200.ConfigList(Config_1200.RS485波特率设置).IndataValue)
             EditConfig_3.CValue = Define_HED200.BigConfig_1200.ConfigList(Config_1200.对比度).IndataValue
             EditConfig_4.CValue = Define_HED200.BigConfig_1200.ConfigList(Config_1200.背光亮度).IndataValue
             EditConfig_5.CValue = Define_HED200.BigConfig_1200.ConfigList(Config_1200.背光时间).IndataValue
             EditConfig_6.CValue = Define_HED200.BigConfig_1200.ConfigList(Config_1200.维护密码).IndataValue
-            ComboBox4.SelectedIndex = Define_HED200.BigConfig_1200.ConfigList(Config_1200.本地远端选择).IndataValue
+            SetComboIndex(ComboBox4, Define_HED200.BigConfig_1200.ConfigList(Config_1200.本地远端选择).IndataValue)
             EditConfig_7.CValue = Define_HED200.BigConfig_1200.ConfigList(Config_1200.logo和按键背光设置).IndataValue
             EditConfig_8.CValue = Define_HED200.BigConfig_1200.ConfigList(Config_1200.开机界面时长).IndataValue
             EditConfig_9.CValue = Define_HED200.BigConfig_1200.ConfigList(Config_1200.息屏亮度).IndataValue

@@ -46,10 +46,10 @@ Public Class Frm_Sensor_6_10
 
     Private Sub ReadValue()
         Try
-            ComboBox1.SelectedIndex = Define_HED200.BigConfig_1300.ConfigList(38 * Index + Config_1300.传感器1类型).IndataValue
-            ComboBox2.SelectedIndex = Define_HED200.BigConfig_1300.ConfigList(38 * Index + Config_1300.传感器1曲线类型).IndataValue
-            ComboBox3.SelectedIndex = Define_HED200.BigConfig_1300.ConfigList(38 * Index + Config_1300.传感器1开路动作).IndataValue
-            ComboBox4.SelectedIndex = Define_HED200.BigConfig_1300.ConfigList(38 * Index + Config_1300.传感器1显示单位).IndataValue
+            SetComboIndex(ComboBox1, Define_HED200.BigConfig_1300.ConfigList(38 * Index + Config_1300.传感器1类型).IndataValue)
+            SetComboIndex(ComboBox2, Define_HED200.BigConfig_1300.ConfigList(38 * Index + Config_1300.传感器1曲线类型).IndataValue)
+            SetComboIndex(ComboBox3, Define_HED200.BigConfig_1300.ConfigList(38 * Index + Config_1300.传感器1开路动作).IndataValue)
+            SetComboIndex(ComboBox4, Define_HED200.BigConfig_1300.ConfigList(38 * Index + Config_1300.传感器1显示单位).IndataValue)
             CheckBox1.Checked = IIf(Define_HED200.BigConfig_1300.ConfigList(38 * Index + Config_1300.传感器1上限警告使能).IndataValue = 1, True, False)
             EditConfig_1.CValue = Define_HED200.BigConfig_1300.ConfigList(38 * Index + Config_1300.传感器1上限警告设置值).IndataValue
             EditConfig_2.CValue = Define_HED200.BigConfig_1300.ConfigList(38 * Index + Config_1300.传感器1上限警告返回值).IndataValue
@@ -80,7 +80,7 @@ Public Class Frm_Sensor_6_10
             CheckBox4.Checked = IIf(Define_HED200.BigConfig_1300.ConfigList(6 * Index + Config_1300.传感器1低停机使能).IndataValue = 1, True, False)
             EditConfig_9.CValue = Define_HED200.BigConfig_1300.ConfigList(6 * Index + Config_1300.传感器1低停机设置).IndataValue
             EditConfig_10.CValue = Define_HED200.BigConfig_1300.ConfigList(6 * Index + Config_1300.传感器1低停机延时).IndataValue
-            ComboBox5.SelectedIndex = Define_HED200.BigConfig_1300.ConfigList(Index + Config_1300.可编程传感器1报警范围).IndataValue
+            SetComboIndex(ComboBox5, Define_HED200.BigConfig_1300.ConfigList(Index + Config_1300.可编程传感器1报警范围).IndataValue)
             TextBox1.Text = Choose(Index + 1, Define_HED200.Config_string.传感器1字符串, Define_HED200.Config_string.传感器2字符串, Define_HED200.Config_string.传感器3字符串, Define_HED200.Config_string.传感器4字符串)
         Catch ex As Exception
             MsgBox(ex.Message & vbCr & "Error:" & Me.Name & ".ReadValue", MsgBoxStyle.Critical)

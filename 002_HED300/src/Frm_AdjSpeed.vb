@@ -22,7 +22,7 @@ Public Class Frm_AdjSpeed
 
     Private Sub Frm_Module_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The combo items must exist before ReadValue sets SelectedIndex. An index past the item
-        ' count throws, and the Catch then skips every later field.
+        ' count is reported, and the other fields still load.
         AddComboItem(Me.ComboBox3, Interface_C, Interface_TW, Interface_E)
         AddComboItem(Me.ComboBox1, TDSelect_C, TDSelect_TW, TDSelect_E)
         Call Linguister()
@@ -33,8 +33,8 @@ Public Class Frm_AdjSpeed
         Try
             ' The ConfigList slots are not in control order. Slot 3 is the channel and slots 1 and
             ' 2 are the start and max values, so keep WriteValue's mapping in step with this one.
-            Me.ComboBox3.SelectedIndex = BigConfig_2000.ConfigList(0).IndataValue
-            Me.ComboBox1.SelectedIndex = BigConfig_2000.ConfigList(3).IndataValue
+            SetComboIndex(Me.ComboBox3, BigConfig_2000.ConfigList(0).IndataValue)
+            SetComboIndex(Me.ComboBox1, BigConfig_2000.ConfigList(3).IndataValue)
             Me.EditConfig_1.CValue = BigConfig_2000.ConfigList(1).IndataValue
             Me.EditConfig_2.CValue = BigConfig_2000.ConfigList(2).IndataValue
             Me.EditConfig_3.CValue = BigConfig_2000.ConfigList(4).IndataValue

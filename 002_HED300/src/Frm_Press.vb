@@ -32,7 +32,7 @@ Public Class Frm_Press
         Try
             ' Table slots 86–95 hold unit, min speed, high enable, high set/return/delay, then low
             ' enable, low set/return/delay.
-            ComboBox1.SelectedIndex = Define_HED300.BigConfig_1300.ConfigList(86).IndataValue
+            SmartGen.Common.SetComboIndex(ComboBox1, Define_HED300.BigConfig_1300.ConfigList(86).IndataValue)
             EditConfig_1.CValue = Define_HED300.BigConfig_1300.ConfigList(87).IndataValue
             ' Only a stored 1 counts as enabled; any other value unchecks.
             CheckBox1.Checked = VB.IIf(Define_HED300.BigConfig_1300.ConfigList(88).IndataValue = 1, True, False)

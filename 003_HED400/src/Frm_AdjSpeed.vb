@@ -42,7 +42,7 @@ Public Class Frm_AdjSpeed
     ''' <summary>
     ''' Each control is tied to a fixed ConfigList index, and WriteValue must use the same index for
     ''' it. Combos must already hold their items before this runs, because an index past the item
-    ''' count throws.
+    ''' count is reported instead of set.
     ''' </summary>
     Private Sub ReadValue()
 
@@ -50,10 +50,10 @@ Public Class Frm_AdjSpeed
             ' Only a stored value of exactly 1 checks the box. Any other number reads as
             ' unchecked.
             CheckBox3.Checked = IIf(BigConfig_1200.ConfigList(0).IndataValue = 1, True, False)
-            ComboBox3.SelectedIndex = BigConfig_1200.ConfigList(1).IndataValue
+            SmartGen.Common.SetComboIndex(ComboBox3, BigConfig_1200.ConfigList(1).IndataValue)
             ' ComboBox4 is set before ComboBox2 because its handler rebuilds ComboBox2's items.
             ' Setting ComboBox2 afterwards applies the stored index to the final list.
-            ComboBox4.SelectedIndex = BigConfig_1200.ConfigList(4).IndataValue
+            SmartGen.Common.SetComboIndex(ComboBox4, BigConfig_1200.ConfigList(4).IndataValue)
             EditConfig_1.CValue = BigConfig_1200.ConfigList(12).IndataValue
             EditConfig_2.CValue = BigConfig_1200.ConfigList(13).IndataValue
             EditConfig_3.CValue = BigConfig_1200.ConfigList(14).IndataValue
@@ -61,12 +61,12 @@ Public Class Frm_AdjSpeed
             EditConfig_5.CValue = BigConfig_1200.ConfigList(16).IndataValue
             EditConfig_6.CValue = BigConfig_1200.ConfigList(17).IndataValue
             CheckBox2.Checked = IIf(BigConfig_1200.ConfigList(2).IndataValue = 1, True, False)
-            ComboBox2.SelectedIndex = BigConfig_1200.ConfigList(3).IndataValue
+            SmartGen.Common.SetComboIndex(ComboBox2, BigConfig_1200.ConfigList(3).IndataValue)
             EditConfig_10.CValue = BigConfig_1200.ConfigList(5).IndataValue
             EditConfig_11.CValue = BigConfig_1200.ConfigList(6).IndataValue
             ' ComboBox5 is set before ComboBox6, since ComboBox5's handler rebuilds ComboBox6. The
-            ' stored index is kept only if it is in range of the final list. Otherwise ComboBox6 falls back to 0.
-            ComboBox5.SelectedIndex = BigConfig_1200.ConfigList(9).IndataValue
+            ' stored index is kept only if it is in range of the final list, else ComboBox6 is 0.
+            SmartGen.Common.SetComboIndex(ComboBox5, BigConfig_1200.ConfigList(9).IndataValue)
             ComboBox6.SelectedIndex = IIf(BigConfig_1200.ConfigList(8).IndataValue < ComboBox6.Items.Count, BigConfig_1200.ConfigList(8).IndataValue, 0)
             CheckBox5.Checked = IIf(BigConfig_1200.ConfigList(7).IndataValue = 1, True, False)
             EditConfig_13.CValue = BigConfig_1200.ConfigList(10).IndataValue

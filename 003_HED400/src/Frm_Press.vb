@@ -41,10 +41,10 @@ Public Class Frm_Press
             ' ComboBox1 is set before any editor value, so its SelectedIndexChanged handler picks
             ' the unit settings first and the values below load into editors already set up for
             ' that unit.
-            ComboBox1.SelectedIndex = BigConfig_1300.ConfigList(408).IndataValue
-            ComboBox2.SelectedIndex = BigConfig_1300.ConfigList(407).IndataValue
-            ComboBox7.SelectedIndex = BigConfig_1300.ConfigList(409).IndataValue
-            ComboBox3.SelectedIndex = BigConfig_1300.ConfigList(424).IndataValue
+            SetComboIndex(ComboBox1, BigConfig_1300.ConfigList(408).IndataValue)
+            SetComboIndex(ComboBox2, BigConfig_1300.ConfigList(407).IndataValue)
+            SetComboIndex(ComboBox7, BigConfig_1300.ConfigList(409).IndataValue)
+            SetComboIndex(ComboBox3, BigConfig_1300.ConfigList(424).IndataValue)
             ' Only a stored 1 checks the box. Any other value leaves it unchecked.
             CheckBox1.Checked = IIf(BigConfig_1300.ConfigList(416).IndataValue = 1, True, False)
             EditConfig_2.CValue = BigConfig_1300.ConfigList(417).IndataValue

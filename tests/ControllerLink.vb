@@ -91,14 +91,16 @@ Public NotInheritable Class ControllerLink
         Main.TreeView1.Focus()
     End Sub
 
-    ' Message boxes the cycle shows are noted and closed.
+    ' Message boxes the cycle shows are noted and closed. The close is posted, so a box that
+    ' closing one opens is closed in its turn.
     Private Sub CloseBoxes_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles CloseBoxes.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
-            If f.GetType().Name.Contains("MessageBox") Then
+            If f.GetType().Name.Contains("MessageBox") AndAlso f.Tag Is Nothing Then
                 ' Mono's message box draws its text and keeps it in a field of its own.
                 Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 Messages.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))
-                f.Close()
+                f.Tag = Messages.Last()
+                f.BeginInvoke(New MethodInvoker(AddressOf f.Close))
             End If
         Next
     End Sub

@@ -255,8 +255,9 @@ Public Class HED200Tests
 
     <Fact>
     Public Sub UserPageShowsItsPagesAndStoresThemWhenLeft()
-        ' One page of layout 4: nodes 5 and 6 in the left column, 7 and 8 in the right (the initial pages hold 1 to 4).
-        Using link As New ControllerLink("HED200", Base & Seed(1700, 1, 4, 5, 6, 7, 8))
+        ' A page of layout 4: nodes 5 and 6 in the left column, 7 and 8 in the right (the initial pages hold 1 to 4),
+        ' then a full alarm page of layout 4.
+        Using link As New ControllerLink("HED200", Base & Seed(1700, 2, 4, 5, 6, 7, 8, 4, 65280))
             Dim page As Frm_UserPage_HGM6100N = link.Open("ECU")
             link.Read()
             Dim first As HED400.DefinePage_HGM6100N = page.FlowLayoutPanel2.Controls(0)
@@ -264,7 +265,22 @@ Public Class HED200Tests
             Assert.Equal({5, 6, 7, 8}, rows.Select(Function(r) r.NodeIndex).OrderBy(Function(n) n))
             Assert.Contains(rows, Function(r) r.DispalyText.EndsWith("5 ChargeVolt"))
             link.Open("Module")                        ' leaving the page stores its pages
-            Assert.Equal({4US, 5US, 6US, 7US, 8US}, BigConfig_1700.ConfigList.Skip(1).Take(5).Select(Function(c) c.IndataValue))
+            Assert.Equal({2US, 4US, 5US, 6US, 7US, 8US, 4US, 65280US, 0US}, BigConfig_1700.ConfigList.Take(9).Select(Function(c) c.IndataValue))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TraditionalChineseNodeWithoutAPageClosesTheOpenOne()
+        Using link As New ControllerLink("HED200", Base)
+            Dim language As Integer = link.Main.CmbLanguage.SelectedIndex
+            link.Main.CmbLanguage.SelectedIndex = 1
+            Try
+                Dim open As Form = link.Open("Module")
+                link.Open("ACSet")
+                Assert.True(open.IsDisposed)
+            Finally
+                link.Main.CmbLanguage.SelectedIndex = language
+            End Try
         End Using
     End Sub
 

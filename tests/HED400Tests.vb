@@ -44,6 +44,18 @@ Public Class HED400Tests
     End Sub
 
     <Fact>
+    Public Sub AdjustSpeedPageReadAgainTakesTheRemoteSensorTypeOfTheLongList()
+        ' Remote channel 2 offers resistance, current and voltage; the page shows channel 0 before the read.
+        Using link As New ControllerLink("HED400", Pw & "1208 2" & vbLf & "1209 2" & vbLf & "1218 1" & vbLf)
+            Dim page As Frm_AdjSpeed = link.Open("AdjSpeed")
+            link.Read()
+            Assert.Equal({2, 2}, {page.ComboBox5.SelectedIndex, page.ComboBox6.SelectedIndex})
+            Assert.True(page.CheckBox1.Checked)
+            Assert.DoesNotContain(ControllerLink.Messages, Function(m) m.Contains("ReadValue"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub WriteWithAnotherControllerPasswordNeedsThatPasswordTyped()
         Using link As New ControllerLink("HED400", "1001 1234" & vbLf & "1717 77" & vbLf)
             Dim page As Frm_Press = link.Open("Press")

@@ -41,7 +41,7 @@ Public Class Frm_Output
         chks = New CheckBox() {CheckBox1, CheckBox2}
 
         Linguister()
-        ' Must run after the AddComboItem calls. Setting SelectedIndex on an empty list throws.
+        ' Must run after the AddComboItem calls: an empty list refuses its stored index.
         ReadValue()
     End Sub
 

@@ -147,6 +147,7 @@ Public Class HED400Tests
             page.DateTimePicker2.Value = #3/15/2024 10:20:30 AM#
             Click(link, page.TimeSet_Command)
             Assert.Equal(New UShort() {24, 3, 15, 5, 10, 20, 30}, Regs(link, 189, 7))
+            link.CycleUntil(Function() page.LblV_11.Text = "2024-03-15" AndAlso page.LblV_12.Text = "10:20:30")
         End Using
     End Sub
 

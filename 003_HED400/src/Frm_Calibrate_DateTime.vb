@@ -61,6 +61,11 @@ Public Class Frm_Calibrate_DateTime
                 byName = Format(Define_HED300.RealTimeData(RunTimeEntry), "#0")
                 byName = byName & ":" & Format(Define_HED300.RealTimeData(RunTimeEntry + 1), "00")
                 byName = byName & ":" & Format(Define_HED300.RealTimeData(RunTimeEntry + 2), "00")
+                ' HED400's monitor data also holds the module clock, read back from the registers
+                ' the Set buttons write (89 to 95): two-digit year, month, day, weekday, hour,
+                ' minute, second.
+                LblV_11.Text = "20" & Format(Define_HED300.RealTimeData(89), "00") & "-" & Format(Define_HED300.RealTimeData(90), "00") & "-" & Format(Define_HED300.RealTimeData(91), "00")
+                LblV_12.Text = Format(Define_HED300.RealTimeData(93), "00") & ":" & Format(Define_HED300.RealTimeData(94), "00") & ":" & Format(Define_HED300.RealTimeData(95), "00")
             End If
             LblV_21.Text = byName
 
